@@ -163,6 +163,14 @@ Public Class frmMain
         End If
     End Sub
 
+    ''' <summary>
+    ''' The power key looks pressed like the other keys and opens the program's menu at the key.
+    ''' </summary>
+    Private Sub btPower_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        btPower.Left = btPower.Left + 1
+        btPower.Top = btPower.Top + 1
+        PopupMenuStrip.Show(btPower, e.Location)
+    End Sub
     Private Sub btPower_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btPower.MouseUp
         If e.Button = MouseButtons.Left Then
             btPower.Left = btPower.Left - 1

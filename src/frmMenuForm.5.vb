@@ -114,7 +114,7 @@ Partial Public Class frmMenuForm
     ''' </summary>
     Private Sub btOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btOK.Click
         If SaveSetting() = True Then
-            MsgBox("OK ", MsgBoxStyle.OK + MsgBoxStyle.Information, "Save Template")
+            MsgBox("OK ", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Save Template")
             mModified = True
             mOpen = True
             Me.Close()

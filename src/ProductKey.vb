@@ -1,0 +1,3 @@
+Public Class ProductKey
+    Inherits System.Windows.Forms.Form
+End Class

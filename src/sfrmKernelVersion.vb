@@ -1,0 +1,3 @@
+Public Class sfrmKernelVersion
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class sfrmUserID
+    Inherits System.Windows.Forms.Form
+End Class
