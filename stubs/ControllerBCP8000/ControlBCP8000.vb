@@ -22,4 +22,13 @@ Public Class ControlBCP8000
     Public Function UpdateKernal(ByVal Password As String, ByVal FileName As String) As Boolean
         Return False
     End Function
+    Public Function ReadKernelVersion(ByVal Password As String, ByRef Version As String) As Boolean
+        Return False
+    End Function
+    Public Function WriteUserID(ByVal Password As String, ByVal UserID As String) As Boolean
+        Return False
+    End Function
+    Public Function ReadProductKey(ByVal Password As String, ByRef Key As String) As Boolean
+        Return False
+    End Function
 End Class
