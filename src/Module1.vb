@@ -300,8 +300,9 @@ Module Module1
         FS = My.Computer.FileSystem.ReadAllText(mFileName).ToString
         ' The third character is whatever followed the first two-digit token. Files using a
         ' separator other than a comma still parse, and every string is split on that same
-        ' character.
+        ' character. mR takes it too, so SaveCurrentVal writes the file back with it.
         mS = FS.Substring(2, 1)
+        mR = mS
         ' This is set after the read, so a missing file or one shorter than three characters
         ' raises to the caller instead of returning False. A later parse error, such as a missing
         ' separator giving Left a negative length, jumps to L0. Globals filled before the error

@@ -382,7 +382,7 @@ Partial Public Class frmMenuForm
     ''' Each handler in this group lists the other three boxes. Adding a box to the group means
     ''' adding it to every one of these lists.
     ''' </summary>
-    Private Sub CheckBox46_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox46_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox46.CheckedChanged
         If CheckBox46.Checked = True Then
             CheckBox51.Checked = True
             CheckBox41.Checked = True

@@ -7,7 +7,7 @@ Partial Public Class frmMenuForm
     ''' start-point and delimiter fields and finally copies the loaded settings into the b*
     ''' variables and N.
     ''' </summary>
-    Private Sub frmMenuForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmMenuForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
 
         ' Text is picked by exact match on the culture's English name. Any culture whose name
@@ -1353,10 +1353,11 @@ Partial Public Class frmMenuForm
         ' The b* snapshot is taken after every redraw and selection above, so it holds the values
         ' as they stand at the end of load. 0 To 9 is inclusive, giving ten menus and ten forms,
         ' the same count the menu and form lists offer. bMenu, bForm, dMenu and dForm must each
-        ' hold at least ten elements.
+        ' hold at least ten elements. The copies share nothing with dMenu and dForm, so edits
+        ' made in the editor leave them as they were.
         For i = 0 To 9
-            bMenu(i) = dMenu(i)
-            bForm(i) = dForm(i)
+            bMenu(i) = dMenu(i).Clone()
+            bForm(i) = dForm(i).Clone()
         Next
         ' The start point and both delimiter values join the snapshot alongside the menus and
         ' forms.

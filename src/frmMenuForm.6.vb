@@ -511,9 +511,8 @@ Partial Public Class frmMenuForm
                 Case "Chinese (Taiwan)" '「Chinese (Taiwan)」: 英語名稱（「中文(台灣)」: 本地語言名稱） 
                     If MsgBox("要將設定存檔嗎 ?(Y/N) ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                         If SaveSetting() Then
-                            ' RestoreVal runs before Close on every path that closes the form,
-                            ' including after a successful save.
-                            RestoreVal()
+                            ' A successful save keeps what SaveSetting stored. RestoreVal runs
+                            ' only on the paths that discard the session's changes.
                             Close()
                         End If
                     Else
@@ -523,7 +522,6 @@ Partial Public Class frmMenuForm
                 Case "Chinese (People's Republic of China)"
                     If MsgBox("要将设定存档吗 ?(Y/N) ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                         If SaveSetting() Then
-                            RestoreVal()
                             Close()
                         End If
                     Else
@@ -533,7 +531,6 @@ Partial Public Class frmMenuForm
                 Case Else
                     If MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                         If SaveSetting() Then
-                            RestoreVal()
                             Close()
                         End If
                     Else

@@ -16,7 +16,7 @@ Partial Public Class frmMenuForm
         StartFrom = IIf(cbStartFrom.SelectedIndex = 0, 129, 1)
         ' The start position and delimiter are required only when cbDelimiter is not "0".
         If cbStartFrom.Text = "" And cbDelimiter.Text <> "0" Then
-            tbcAPTemplate.SelectedIndex = 3
+            tbcAPTemplate.SelectedIndex = 4
             Select Case My.Application.Culture.EnglishName
                 Case "Chinese (Taiwan)"
                     MsgBox("'程式起始位置' 不能空白！", MsgBoxStyle.Critical, "Save Template")
@@ -29,7 +29,7 @@ Partial Public Class frmMenuForm
         End If
 
         If tbC1.Text = "" And cbDelimiter.Text <> "0" Then
-            tbcAPTemplate.SelectedIndex = 3
+            tbcAPTemplate.SelectedIndex = 4
             Select Case My.Application.Culture.EnglishName
                 Case "Chinese (Taiwan)"
                     MsgBox("'資料欄位分隔符' 不能空白！", MsgBoxStyle.Critical, "Save Template")
@@ -59,7 +59,7 @@ Partial Public Class frmMenuForm
                 Delimiter2 = 0
             Else
                 If tbC2.Text = "" Then
-                    tbcAPTemplate.SelectedIndex = 3
+                    tbcAPTemplate.SelectedIndex = 4
                     Select Case My.Application.Culture.EnglishName
                         Case "Chinese (Taiwan)"
                             MsgBox("'資料欄位分隔符' 不能空白！", MsgBoxStyle.Critical, "Save Template")
@@ -105,7 +105,7 @@ Partial Public Class frmMenuForm
                 Case Else
                     MsgBox("Barcode length must four characters. ", MsgBoxStyle.Exclamation)
             End Select
-            tbcAPTemplate.SelectedIndex = 2
+            tbcAPTemplate.SelectedIndex = 3
             BarcodeConfig.SelectedIndex = 6
             TextBox1.SelectionStart = 0
             TextBox1.SelectionLength = TextBox1.TextLength
@@ -119,7 +119,7 @@ Partial Public Class frmMenuForm
                 Case Else
                     MsgBox("User define length must six characters. ", MsgBoxStyle.Exclamation)
             End Select
-            tbcAPTemplate.SelectedIndex = 2
+            tbcAPTemplate.SelectedIndex = 3
             BarcodeConfig.SelectedIndex = 6
             TextBox2.SelectionStart = 0
             TextBox2.SelectionLength = TextBox2.TextLength
@@ -238,7 +238,7 @@ Partial Public Class frmMenuForm
             ' The whole byte is replaced, not a single bit.
             M(14) = IIf(CheckBox58.Checked, &H66, &H0)
 
-            If CheckBox73.Checked Then
+            If CheckBox88.Checked Then
                 ' The whole text is read as hex. When unchecked, the byte is stored as 0, not left
                 ' unchanged.
                 M(53) = Val("&H" & TextBox26.Text)
@@ -353,7 +353,7 @@ Partial Public Class frmMenuForm
                     Case Else
                         MsgBox("Barcode length must four characters. ", MsgBoxStyle.Exclamation)
                 End Select
-                tbcAPTemplate.SelectedIndex = 2
+                tbcAPTemplate.SelectedIndex = 3
                 BarcodeConfig.SelectedIndex = 14
                 TextBox4.SelectionStart = 0
                 TextBox4.SelectionLength = TextBox4.TextLength
@@ -367,12 +367,10 @@ Partial Public Class frmMenuForm
                     Case Else
                         MsgBox("User define length must six characters. ", MsgBoxStyle.Exclamation)
                 End Select
-                tbcAPTemplate.SelectedIndex = 2
+                tbcAPTemplate.SelectedIndex = 3
                 BarcodeConfig.SelectedIndex = 14
                 TextBox3.SelectionStart = 0
                 TextBox3.SelectionLength = TextBox3.TextLength
-                tbcAPTemplate.SelectedIndex = 2
-                BarcodeConfig.SelectedIndex = 15
                 TextBox3.Focus()
             Else
                 If RadioButton4.Checked Then
@@ -405,8 +403,8 @@ Partial Public Class frmMenuForm
                         Case Else
                             MsgBox("Barcode length must four characters. ", MsgBoxStyle.Exclamation)
                     End Select
-                    tbcAPTemplate.SelectedIndex = 2
-                    BarcodeConfig.SelectedIndex = 16
+                    tbcAPTemplate.SelectedIndex = 3
+                    BarcodeConfig.SelectedIndex = 15
                     TextBox6.SelectionStart = 0
                     TextBox6.SelectionLength = TextBox6.TextLength
                     TextBox6.Focus()
@@ -420,8 +418,8 @@ Partial Public Class frmMenuForm
                         Case Else
                             MsgBox("User define length must six characters. ", MsgBoxStyle.Exclamation)
                     End Select
-                    tbcAPTemplate.SelectedIndex = 2
-                    BarcodeConfig.SelectedIndex = 16
+                    tbcAPTemplate.SelectedIndex = 3
+                    BarcodeConfig.SelectedIndex = 15
                     TextBox5.SelectionStart = 0
                     TextBox5.SelectionLength = TextBox5.TextLength
                     TextBox5.Focus()
@@ -456,8 +454,8 @@ Partial Public Class frmMenuForm
                             Case Else
                                 MsgBox("Barcode length must four characters. ", MsgBoxStyle.Exclamation)
                         End Select
-                        tbcAPTemplate.SelectedIndex = 2
-                        BarcodeConfig.SelectedIndex = 17
+                        tbcAPTemplate.SelectedIndex = 3
+                        BarcodeConfig.SelectedIndex = 16
                         TextBox8.SelectionStart = 0
                         TextBox8.SelectionLength = TextBox8.TextLength
                         TextBox8.Focus()
@@ -471,8 +469,8 @@ Partial Public Class frmMenuForm
                             Case Else
                                 MsgBox("User define length must six characters. ", MsgBoxStyle.Exclamation)
                         End Select
-                        tbcAPTemplate.SelectedIndex = 2
-                        BarcodeConfig.SelectedIndex = 17
+                        tbcAPTemplate.SelectedIndex = 3
+                        BarcodeConfig.SelectedIndex = 16
                         TextBox7.SelectionStart = 0
                         TextBox7.SelectionLength = TextBox7.TextLength
                         TextBox7.Focus()

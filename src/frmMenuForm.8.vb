@@ -26,8 +26,27 @@ Partial Public Class frmMenuForm
         If mI <> "59" Then If TextBox23.Text = mTxt Then CompareText = True
     End Function
 
+    ''' <summary>
+    ''' One handler for the code ID keys. Key N writes the pad's code into TextBox(N-36) and
+    ''' Button1 into TextBox26. A code another key's box already holds is refused.
+    ''' </summary>
     Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click, Button46.Click, Button47.Click, Button48.Click, Button49.Click, Button50.Click, Button51.Click, Button52.Click, Button53.Click, Button54.Click, Button55.Click, Button56.Click, Button57.Click, Button58.Click, Button59.Click, Button1.Click
-
+        Dim mI As String = sender.name.ToString.Substring(6)
+        mKeyC = ""
+        sfrmPad.ShowDialog()
+        If mKeyC = "" Then Exit Sub
+        If CompareText(mI, mKeyC) Then
+            Select Case My.Application.Culture.EnglishName
+                Case "Chinese (Taiwan)"
+                    MsgBox("代碼 '" + mKeyC + "' 已被使用！", MsgBoxStyle.Exclamation)
+                Case "Chinese (People's Republic of China)"
+                    MsgBox("代码 '" + mKeyC + "' 已被使用！", MsgBoxStyle.Exclamation)
+                Case Else
+                    MsgBox("Code '" + mKeyC + "' is already used !", MsgBoxStyle.Exclamation)
+            End Select
+            Exit Sub
+        End If
+        tbCodeID.Controls("TextBox" & IIf(mI = "1", 26, Val(mI) - 36)).Text = mKeyC
     End Sub
 
     ''' <summary>
@@ -154,9 +173,9 @@ Partial Public Class frmMenuForm
     Private Sub SaveCurrentMenu()
 
         With dMenu(CurrentMenu)
-            ' List indices 0 to 9 are stored as they are. Higher indices are shifted by &H77, so
-            ' index 10 is stored as 129. An unselected list (-1) is stored as -1.
-            .Esc = IIf(cbMenuESC.SelectedIndex > 9, cbMenuESC.SelectedIndex + &H77, cbMenuESC.SelectedIndex)
+            ' As NextItem below: list indices 0 to 10 are stored as they are. Higher indices are
+            ' shifted by &H76, so index 11 is stored as 129. An unselected list (-1) is stored as -1.
+            .Esc = IIf(cbMenuESC.SelectedIndex > 10, cbMenuESC.SelectedIndex + &H76, cbMenuESC.SelectedIndex)
             .Caption = tbCaption.Text
             ' Starting from 0 clears any flags saved earlier. Bit 1 is bPass, bit 2 is bSaveCap
             ' and bit 4 is bSaveSel, so all three checked gives 7.
@@ -164,9 +183,8 @@ Partial Public Class frmMenuForm
             .Data = .Data Or IIf(bSaveCap.Checked, 2, 0)
             .Data = .Data Or IIf(bSaveSel.Checked, 4, 0)
             .Item(0) = tbItem1.Text
-            ' The threshold here is 10, not 9 as for Esc, and the offset is &H76. Index 11 is
-            ' stored as 11 + 118 = 129, the same code as the first shifted Esc entry. Indices 0 to
-            ' 10 are stored directly.
+            ' The threshold here is 10, as for Esc, and the offset is &H76. Index 11 is stored as
+            ' 11 + 118 = 129. Indices 0 to 10 are stored directly.
             .NextItem(0) = IIf(cbNext1.SelectedIndex > 10, cbNext1.SelectedIndex + &H76, cbNext1.SelectedIndex)
             .Item(1) = tbItem2.Text
             .NextItem(1) = IIf(cbNext2.SelectedIndex > 10, cbNext2.SelectedIndex + &H76, cbNext2.SelectedIndex)

@@ -34,8 +34,9 @@ Public Class sfrmLookup
         End If
         'save directly 
         dForm(CurrentForm).InitValue(CurrentLine) = IIf(cbInitValue.Checked, 1, 0)
-        ' These fields are not shown in this dialog and are always reset to 0 on save.
-        dForm(CurrentForm).InitialValue(CurrentLine) = 0
+        ' These fields are not shown in this dialog and are always reset on save: numbers to 0,
+        ' the strings InitialValue and LeadCode to empty.
+        dForm(CurrentForm).InitialValue(CurrentLine) = ""
         dForm(CurrentForm).AddPrefix(CurrentLine) = IIf(cbAddPrefix.Checked, 1, 0)
         dForm(CurrentForm).Prefix(CurrentLine) = tbPrefix.Text
         ' The length is counted in characters, so "AB" stores 2 and an empty prefix stores 0.
@@ -47,7 +48,7 @@ Public Class sfrmLookup
         dForm(CurrentForm).BarcodeStartPosition(CurrentLine) = 0
         dForm(CurrentForm).BarcodeMaxLength(CurrentLine) = 0
         dForm(CurrentForm).AutoENTER(CurrentLine) = 0
-        dForm(CurrentForm).LeadCode(CurrentLine) = 0
+        dForm(CurrentForm).LeadCode(CurrentLine) = ""
         If cbFixdata.Checked Then
             dForm(CurrentForm).FixDataLength(CurrentLine) = Val(tbFixDataLength.Text)
             ' The stored value is 1 to 4 for the four list entries. 0 is kept for lines without a
