@@ -73,14 +73,17 @@ Module Module1
     Public Iz(1, 7) As Byte
 #End Region
     ''' <summary>
-    ''' dMenu and dForm slots 0–9 must exist before SetDefaultVal fills them. Slot 10 of each array
-    ''' is declared but not created here.
+    ''' dMenu and dForm slots 0–9 and dLookup slots 0–2 must exist before SetDefaultVal fills them.
+    ''' Slot 10 of each menu and form array is declared but not created here.
     ''' </summary>
     Sub Main()
         Dim i As Integer
         For i = 0 To 9
             dMenu(i) = New MenuArchive
             dForm(i) = New FormArchive
+        Next i
+        For i = 0 To 2
+            dLookup(i) = New LookupArchive
         Next i
         For i = 0 To 2047
             L(i) = 0
