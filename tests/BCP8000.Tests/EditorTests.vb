@@ -1,0 +1,225 @@
+' The tests share Module1's tables, so none may run alongside another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The template editor (frmMenuForm) and the dialogs it opens, driven through their own handlers
+''' under Xvfb. Message boxes and the key pad are answered by Click.
+''' </summary>
+Public Class EditorTests
+    ''' <summary>
+    ''' Fresh tables from the shipped Default.mag, as New loads them.
+    ''' </summary>
+    Private Shared Sub Reset()
+        For i As Integer = 0 To 9
+            dMenu(i) = New MenuArchive
+            dForm(i) = New FormArchive
+            If i < 3 Then dLookup(i) = New LookupArchive
+        Next
+        Assert.True(SetDefaultVal())
+    End Sub
+
+    ''' <summary>
+    ''' The editor shown over the current tables, as New and Open show it.
+    ''' </summary>
+    Private Shared Function OpenEditor() As frmMenuForm
+        mFirst = True
+        mFirstForm = True
+        OpenEditor = New frmMenuForm
+        OpenEditor.Show()
+    End Function
+
+    ''' <summary>
+    ''' The editor's control of that name, private ones included.
+    ''' </summary>
+    Private Shared Function C(ByVal f As Form, ByVal name As String) As Object
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>
+    ''' Clicks the button captioned cap in the next modal dialog, typing code into it first (the
+    ''' key pad takes its code from its title).
+    ''' </summary>
+    Private Shared Sub Click(ByVal cap As String, Optional ByVal code As String = "")
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   For Each b As Button In f.Controls.OfType(Of Button)()
+                                       If f.Modal And b.Text.Replace("&", "") = cap Then
+                                           t.Stop()
+                                           If code <> "" Then f.Text = code
+                                           b.PerformClick()
+                                           Exit Sub
+                                       End If
+                                   Next
+                               Next
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Shared Function SaveSetting(ByVal f As frmMenuForm) As Boolean
+        Return GetType(frmMenuForm).GetMethod("SaveSetting", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+    End Function
+
+    Private Shared Function TempApg() As String
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() + ".apg")
+    End Function
+
+    <Fact>
+    Public Sub OkStoresEveryTab()
+        Reset()
+        Dim f = OpenEditor()
+        C(f, "DataType1").SelectedIndex = 2
+        C(f, "Prompt1").Text = "Qty"
+        C(f, "tbcAPTemplate").SelectedIndex = 1
+        C(f, "tbCaption").Text = "Main"
+        C(f, "cbNext1").SelectedIndex = 11
+        C(f, "tbcAPTemplate").SelectedIndex = 2
+        C(f, "TextBox24").Text = "30"
+        f.CheckBox21.Checked = Not f.CheckBox21.Checked
+        C(f, "cbStartFrom").SelectedIndex = 1
+        Click("OK")
+        C(f, "btOK").PerformClick()
+        Assert.False(f.Visible)
+        Assert.True(mModified)
+        Assert.Equal("Qty", dForm(0).Prompt(0))
+        Assert.Equal(CByte(2), dForm(0).DataType(0))
+        Assert.Equal("Main", dMenu(0).Caption)
+        Assert.Equal(CByte(129), dMenu(0).NextItem(0))
+        Assert.Equal(30, dLookup(0).MemberLength)
+        Assert.Equal(If(f.CheckBox21.Checked, 1, 0), M(2) And 1)
+        Assert.Equal(CByte(1), StartFrom)
+    End Sub
+
+    <Fact>
+    Public Sub MenuEscComesBackThroughTheFile()
+        Reset()
+        Dim f = OpenEditor()
+        C(f, "tbcAPTemplate").SelectedIndex = 1
+        C(f, "cbMenuESC").SelectedIndex = 10
+        C(f, "cbMenuName").SelectedIndex = 1
+        C(f, "cbMenuESC").SelectedIndex = 11
+        Assert.True(SaveSetting(f))
+        f.Close()
+        Dim fn = TempApg()
+        Assert.True(SaveCurrentVal(fn))
+        Assert.True(LoadVal(fn))
+        f = OpenEditor()
+        Assert.Equal(10, C(f, "cbMenuESC").SelectedIndex)
+        C(f, "cbMenuName").SelectedIndex = 1
+        Assert.Equal(11, C(f, "cbMenuESC").SelectedIndex)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FailedDelimiterCheckShowsStartup()
+        Reset()
+        Dim f = OpenEditor()
+        f.tbC1.Text = ""
+        Click("OK")
+        Assert.False(SaveSetting(f))
+        Assert.Same(C(f, "tabStartup"), C(f, "tbcAPTemplate").SelectedTab)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FailedLengthCheckShowsItsBarcodeTab()
+        Reset()
+        Dim f = OpenEditor()
+        f.TextBox7.Text = "12"
+        Click("OK")
+        Assert.False(SaveSetting(f))
+        Assert.Same(C(f, "tabBarcode"), C(f, "tbcAPTemplate").SelectedTab)
+        Assert.True(f.BarcodeConfig.SelectedTab.Contains(f.TextBox7))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Gs1CodeIdSavedUnderItsOwnBox()
+        Reset()
+        Dim f = OpenEditor()
+        f.CheckBox73.Checked = False
+        f.CheckBox88.Checked = True
+        f.TextBox26.Text = "5D"
+        Assert.True(SaveSetting(f))
+        Assert.Equal(CByte(&H5D), M(53))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CodeIdKeyRefusesACodeInUse()
+        Reset()
+        Dim f = OpenEditor()
+        C(f, "tbcAPTemplate").SelectedIndex = 3
+        f.CheckBox73.Checked = True
+        f.TextBox10.Text = "5D"
+        Click("Enter", "5D")
+        Click("OK")
+        f.Button45.PerformClick()
+        Assert.Equal("", f.TextBox9.Text)
+        Click("Enter", "5E")
+        f.Button45.PerformClick()
+        Assert.Equal("5E", f.TextBox9.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CancelNoDiscardsEdits()
+        Reset()
+        Dim f = OpenEditor()
+        C(f, "Prompt1").Text = "Qty"
+        C(f, "tbcAPTemplate").SelectedIndex = 1
+        C(f, "tbCaption").Text = "Main"
+        C(f, "tbcAPTemplate").SelectedIndex = 0
+        Assert.Equal("Main", dMenu(0).Caption)
+        mModified = True
+        Click("No")
+        C(f, "btCancel").PerformClick()
+        Assert.Equal("", dMenu(0).Caption)
+        Assert.Equal("", dForm(0).Prompt(0))
+    End Sub
+
+    <Fact>
+    Public Sub CancelYesKeepsWhatWasSaved()
+        Reset()
+        Dim f = OpenEditor()
+        Dim bit = M(2) And 1
+        C(f, "tbcAPTemplate").SelectedIndex = 1
+        C(f, "tbCaption").Text = "Main"
+        f.CheckBox21.Checked = Not f.CheckBox21.Checked
+        mModified = True
+        Click("Yes")
+        C(f, "btCancel").PerformClick()
+        Assert.False(f.Visible)
+        Assert.Equal("Main", dMenu(0).Caption)
+        Assert.Equal(1 - bit, M(2) And 1)
+    End Sub
+
+    <Fact>
+    Public Sub LookupDialogLeavesStringsEmpty()
+        Reset()
+        CurrentForm = 0
+        CurrentLine = 0
+        Dim d As New sfrmLookup
+        d.Show()
+        d.OK_Button.PerformClick()
+        Assert.Equal("", dForm(0).LeadCode(0))
+        Assert.Equal("", dForm(0).InitialValue(0))
+    End Sub
+
+    <Fact>
+    Public Sub VerticalTabSeparatorKeptAfterLoad()
+        Reset()
+        dForm(0).Prompt(0) = "a,b"
+        mR = Chr(11)
+        Dim fn = TempApg()
+        Assert.True(SaveCurrentVal(fn))
+        mR = ","
+        Assert.True(LoadVal(fn))
+        Assert.Equal(Chr(11), mR)
+        Dim fn2 = TempApg()
+        Assert.True(SaveCurrentVal(fn2))
+        Assert.True(LoadVal(fn2))
+        Assert.Equal("a,b", dForm(0).Prompt(0))
+        mR = ","
+    End Sub
+End Class
