@@ -385,6 +385,7 @@ Public Class frmMain
             myMenuShape.AddLine(218, 14, 209, 8)            '-- up right line
             myMenuShape.AddLine(209, 8, 157, 2)            '-- up right line
             myMenuShape.AddLine(157, 2, 115, 1)            '-- up line
+            myMenuShape.CloseFigure()
             ' The region clips both painting and mouse hits. Corners of the bitmap outside the
             ' outline are neither drawn nor clickable.
             Me.Region = New Region(myMenuShape)
