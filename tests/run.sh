@@ -3,7 +3,7 @@
 # that lets Mono's SerialPort open the terminal stand-in's link.
 set -e
 cd "$(dirname "$0")/.."
-dotnet build BCP8000.sln -v q -nologo
+dotnet build BCP8000.slnx -v q -nologo
 bash stubs/ptyshim/build.sh
 display=:$((90 + RANDOM % 100))
 Xvfb $display -screen 0 1280x1024x24 >/dev/null 2>&1 &
