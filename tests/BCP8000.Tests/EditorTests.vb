@@ -1,23 +1,8 @@
-' The tests share Module1's tables, so none may run alongside another.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' The template editor (frmMenuForm) and the dialogs it opens, driven through their own handlers
 ''' under Xvfb. Message boxes and the key pad are answered by Click.
 ''' </summary>
 Public Class EditorTests
-    ''' <summary>
-    ''' Fresh tables from the shipped Default.mag, as New loads them.
-    ''' </summary>
-    Private Shared Sub Reset()
-        For i As Integer = 0 To 9
-            dMenu(i) = New MenuArchive
-            dForm(i) = New FormArchive
-            If i < 3 Then dLookup(i) = New LookupArchive
-        Next
-        Assert.True(SetDefaultVal())
-    End Sub
-
     ''' <summary>
     ''' The editor shown over the current tables, as New and Open show it.
     ''' </summary>
@@ -66,7 +51,7 @@ Public Class EditorTests
 
     <Fact>
     Public Sub OkStoresEveryTab()
-        Reset()
+        TemplateFileTests.StartAsMain()
         Dim f = OpenEditor()
         C(f, "DataType1").SelectedIndex = 2
         C(f, "Prompt1").Text = "Qty"
@@ -92,7 +77,7 @@ Public Class EditorTests
 
     <Fact>
     Public Sub MenuEscComesBackThroughTheFile()
-        Reset()
+        TemplateFileTests.StartAsMain()
         Dim f = OpenEditor()
         C(f, "tbcAPTemplate").SelectedIndex = 1
         C(f, "cbMenuESC").SelectedIndex = 10
@@ -112,7 +97,7 @@ Public Class EditorTests
 
     <Fact>
     Public Sub FailedDelimiterCheckShowsStartup()
-        Reset()
+        TemplateFileTests.StartAsMain()
         Dim f = OpenEditor()
         f.tbC1.Text = ""
         Click("OK")
@@ -123,7 +108,7 @@ Public Class EditorTests
 
     <Fact>
     Public Sub FailedLengthCheckShowsItsBarcodeTab()
-        Reset()
+        TemplateFileTests.StartAsMain()
         Dim f = OpenEditor()
         f.TextBox7.Text = "12"
         Click("OK")
@@ -135,7 +120,7 @@ Public Class EditorTests
 
     <Fact>
     Public Sub Gs1CodeIdSavedUnderItsOwnBox()
-        Reset()
+        TemplateFileTests.StartAsMain()
         Dim f = OpenEditor()
         f.CheckBox73.Checked = False
         f.CheckBox88.Checked = True
@@ -147,9 +132,10 @@ Public Class EditorTests
 
     <Fact>
     Public Sub CodeIdKeyRefusesACodeInUse()
-        Reset()
+        TemplateFileTests.StartAsMain()
         Dim f = OpenEditor()
         C(f, "tbcAPTemplate").SelectedIndex = 3
+        f.BarcodeConfig.SelectedTab = f.tbCodeID
         f.CheckBox73.Checked = True
         f.TextBox10.Text = "5D"
         Click("Enter", "5D")
@@ -164,7 +150,7 @@ Public Class EditorTests
 
     <Fact>
     Public Sub CancelNoDiscardsEdits()
-        Reset()
+        TemplateFileTests.StartAsMain()
         Dim f = OpenEditor()
         C(f, "Prompt1").Text = "Qty"
         C(f, "tbcAPTemplate").SelectedIndex = 1
@@ -180,7 +166,7 @@ Public Class EditorTests
 
     <Fact>
     Public Sub CancelYesKeepsWhatWasSaved()
-        Reset()
+        TemplateFileTests.StartAsMain()
         Dim f = OpenEditor()
         Dim bit = M(2) And 1
         C(f, "tbcAPTemplate").SelectedIndex = 1
@@ -196,7 +182,7 @@ Public Class EditorTests
 
     <Fact>
     Public Sub LookupDialogLeavesStringsEmpty()
-        Reset()
+        TemplateFileTests.StartAsMain()
         CurrentForm = 0
         CurrentLine = 0
         Dim d As New sfrmLookup
@@ -208,7 +194,7 @@ Public Class EditorTests
 
     <Fact>
     Public Sub VerticalTabSeparatorKeptAfterLoad()
-        Reset()
+        TemplateFileTests.StartAsMain()
         dForm(0).Prompt(0) = "a,b"
         mR = Chr(11)
         Dim fn = TempApg()
