@@ -136,7 +136,6 @@ Public Class EditorTests
         Dim f = OpenEditor()
         C(f, "tbcAPTemplate").SelectedIndex = 3
         f.BarcodeConfig.SelectedTab = f.tbCodeID
-        f.CheckBox73.Checked = True
         f.TextBox10.Text = "5D"
         Click("Enter", "5D")
         Click("OK")
@@ -145,6 +144,8 @@ Public Class EditorTests
         Click("Enter", "5E")
         f.Button45.PerformClick()
         Assert.Equal("5E", f.TextBox9.Text)
+        Assert.True(SaveSetting(f))
+        Assert.Equal(CByte(&H5E), M(67))
         f.Close()
     End Sub
 
