@@ -75,10 +75,13 @@ Partial Public Class frmMenuForm
     Private Sub tbcAPTemplate_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbcAPTemplate.SelectedIndexChanged
         ' MyTab still holds the tab being left, so that tab's controls are saved before MyTab
         ' moves to the new selection. Swapping these steps would save the wrong page. Only tabs 0,
-        ' 1 and 2 are saved here.
-        If MyTab = 0 Then SaveCurrentForm()
-        If MyTab = 1 Then SaveCurrentMenu()
-        If MyTab = 2 Then SaveCurrentLookup()
+        ' 1 and 2 are saved here. While mFirst is set, as when Load selects tab 0 in an editor
+        ' opened again, the controls still hold the last session and nothing is saved.
+        If Not mFirst Then
+            If MyTab = 0 Then SaveCurrentForm()
+            If MyTab = 1 Then SaveCurrentMenu()
+            If MyTab = 2 Then SaveCurrentLookup()
+        End If
         MyTab = tbcAPTemplate.SelectedIndex
     End Sub
 

@@ -96,6 +96,19 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub EditorOpenedAgainKeepsTheLoadedMenu()
+        TemplateFileTests.StartAsMain()
+        Dim f = OpenEditor()
+        C(f, "tbcAPTemplate").SelectedIndex = 1
+        dMenu(0).Caption = "Stock"
+        mFirst = True
+        mFirstForm = True
+        GetType(frmMenuForm).GetMethod("frmMenuForm_Load", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {f, EventArgs.Empty})
+        Assert.Equal("Stock", dMenu(0).Caption)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub FailedDelimiterCheckShowsStartup()
         TemplateFileTests.StartAsMain()
         Dim f = OpenEditor()
