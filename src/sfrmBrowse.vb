@@ -166,7 +166,7 @@ Public Class sfrmBrowse
                 If mRes = MsgBoxResult.Yes Then
                     Dim gFileDisplay As New Process
                     With gFileDisplay
-                        .StartInfo.FileName = ("notepad.exe ")
+                        .StartInfo.FileName = ("notepad.exe")
                         .StartInfo.Arguments = TextBox2.Text
                         .Start()
                     End With
