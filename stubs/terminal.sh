@@ -11,7 +11,7 @@ here=$(cd "$(dirname "$0")" && pwd)
 if [ "$1" = stop ]; then
   pid=$(cat "$2/terminal.pid")
   kill -- "-$pid" 2>/dev/null || true
-  while kill -0 "$pid" 2>/dev/null; do sleep 0.1; done
+  while ps -o stat= -p "$pid" | grep -qv Z; do sleep 0.1; done
   rm -f "$2/terminal.pid"
   exit 0
 fi
