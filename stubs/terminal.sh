@@ -18,7 +18,7 @@ fi
 link=$1
 mkdir -p "$2"
 state=$(cd "$2" && pwd)
-[ -f "$here/ptyshim/ptyshim.so" ] || gcc -shared -fPIC -o "$here/ptyshim/ptyshim.so" "$here/ptyshim/ptyshim.c" -ldl
+[ -f "$here/ptyshim/ptyshim.so" ] || bash "$here/ptyshim/build.sh"
 for p in Terminal/bin/Debug/net48/Terminal.exe Notepad/bin/Debug/net48/Notepad.exe; do
   [ -f "$here/$p" ] || dotnet build "$here/${p%%/*}" >&2
 done
