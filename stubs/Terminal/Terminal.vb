@@ -9,8 +9,8 @@
 '''   lookup.txt      the last lookup file          kernel.pkb   the last kernel file
 '''   settings.bin    the last 13 settings bytes    pitch.txt    the last buzzer pitch, decimal
 '''   userid.txt      the last user ID sent
-'''   version.txt     the kernel version it reports ("1.00" when missing)
-'''   productkey.txt  the product key it reports ("0000-0000-0000-0000" when missing)
+'''   version.txt     the kernel version it reports, less a final line end ("1.00" when missing)
+'''   productkey.txt  the product key it reports, likewise ("0000-0000-0000-0000" when missing)
 '''   records.txt     the collected records it serves on upload (empty when missing)
 ''' A wrong password or an unknown command letter gets NAK (21) and changes nothing.
 ''' </summary>
@@ -43,12 +43,13 @@ Module Terminal
             Case "M"
                 Reply(6)
                 Store("template.bin", ReadN(12366))
-            Case "U", "V", "Q"
+            Case "U"
                 Reply(6)
-                Dim Data() As Byte = File.ReadAllBytes(Path.Combine(State, IIf(Command = "U", "records.txt", IIf(Command = "V", "version.txt", "productkey.txt"))))
-                Output.Write(BitConverter.GetBytes(Data.Length), 0, 4)
-                Output.Write(Data, 0, Data.Length)
-                Output.Flush()
+                SendBlock(File.ReadAllBytes(Path.Combine(State, "records.txt")))
+            Case "V", "Q"
+                Reply(6)
+                ' A line end left by an editor is not part of the value.
+                SendBlock(Text.Encoding.ASCII.GetBytes(File.ReadAllText(Path.Combine(State, IIf(Command = "V", "version.txt", "productkey.txt"))).TrimEnd(vbCr, vbLf)))
             Case "L", "K", "I"
                 Reply(6)
                 Store(IIf(Command = "L", "lookup.txt", IIf(Command = "K", "kernel.pkb", "userid.txt")), ReadN(BitConverter.ToInt32(ReadN(4), 0)))
@@ -76,6 +77,12 @@ Module Terminal
 
     Private Sub Store(ByVal Name As String, ByVal Data() As Byte)
         File.WriteAllBytes(Path.Combine(State, Name), Data)
+    End Sub
+
+    Private Sub SendBlock(ByVal Data() As Byte)
+        Output.Write(BitConverter.GetBytes(Data.Length), 0, 4)
+        Output.Write(Data, 0, Data.Length)
+        Output.Flush()
     End Sub
 
     Private Sub Reply(ByVal Code As Byte)
