@@ -23,7 +23,10 @@ Public Class TerminalLinkTests
     End Sub
 
     Private Shared Sub Script(ByVal Args As String)
-        Diagnostics.Process.Start("bash", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/terminal.sh ") & Args).WaitForExit()
+        Dim Info As New Diagnostics.ProcessStartInfo("bash", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/terminal.sh ") & Args)
+        Info.UseShellExecute = False
+        Info.RedirectStandardOutput = True
+        Diagnostics.Process.Start(Info).StandardOutput.ReadToEnd()
     End Sub
 
     ''' <summary>
