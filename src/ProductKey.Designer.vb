@@ -100,11 +100,11 @@ Partial Class ProductKey
         '
         'tbProductKey
         '
-        Me.tbProductKey.Location = New System.Drawing.Point(192, 96)
+        Me.tbProductKey.Location = New System.Drawing.Point(140, 96)
         Me.tbProductKey.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.tbProductKey.ReadOnly = True
         Me.tbProductKey.Name = "tbProductKey"
-        Me.tbProductKey.Size = New System.Drawing.Size(111, 21)
+        Me.tbProductKey.Size = New System.Drawing.Size(163, 21)
         Me.tbProductKey.TabIndex = 20
         '
         'Label3
@@ -144,8 +144,8 @@ Partial Class ProductKey
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackColor = System.Drawing.Color.SeaGreen
-        Me.ClientSize = New System.Drawing.Size(325, 190)
+        Me.BackColor = System.Drawing.Color.SandyBrown
+        Me.ClientSize = New System.Drawing.Size(325, 215)
         Me.ControlBox = False
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.Label8)

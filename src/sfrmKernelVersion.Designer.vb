@@ -100,11 +100,11 @@ Partial Class sfrmKernelVersion
         '
         'tbVersion
         '
-        Me.tbVersion.Location = New System.Drawing.Point(192, 96)
+        Me.tbVersion.Location = New System.Drawing.Point(140, 96)
         Me.tbVersion.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.tbVersion.ReadOnly = True
         Me.tbVersion.Name = "tbVersion"
-        Me.tbVersion.Size = New System.Drawing.Size(111, 21)
+        Me.tbVersion.Size = New System.Drawing.Size(163, 21)
         Me.tbVersion.TabIndex = 20
         '
         'Label3
@@ -144,8 +144,8 @@ Partial Class sfrmKernelVersion
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.BackColor = System.Drawing.Color.SteelBlue
-        Me.ClientSize = New System.Drawing.Size(325, 190)
+        Me.BackColor = System.Drawing.Color.SandyBrown
+        Me.ClientSize = New System.Drawing.Size(325, 215)
         Me.ControlBox = False
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.Label8)

@@ -100,10 +100,10 @@ Partial Class sfrmUserID
         '
         'tbUserID
         '
-        Me.tbUserID.Location = New System.Drawing.Point(192, 96)
+        Me.tbUserID.Location = New System.Drawing.Point(140, 96)
         Me.tbUserID.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.tbUserID.Name = "tbUserID"
-        Me.tbUserID.Size = New System.Drawing.Size(111, 21)
+        Me.tbUserID.Size = New System.Drawing.Size(163, 21)
         Me.tbUserID.TabIndex = 20
         '
         'Label3
@@ -144,7 +144,7 @@ Partial Class sfrmUserID
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.SandyBrown
-        Me.ClientSize = New System.Drawing.Size(325, 190)
+        Me.ClientSize = New System.Drawing.Size(325, 215)
         Me.ControlBox = False
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.Label8)
