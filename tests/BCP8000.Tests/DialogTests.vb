@@ -97,16 +97,16 @@ Public Class DialogTests
 End Class
 
 ''' <summary>
-''' Starts the terminal stand-in with stubs/terminal.sh on a fresh state folder, on the link
-''' BCP_LINK names (/dev/ttyUSB3 if unset), and stops it when the tests are done. The test run
-''' needs LD_PRELOAD set to stubs/ptyshim/ptyshim.so for the dialogs to open the link.
+''' Starts the terminal stand-in with stubs/terminal.sh on /dev/ttyUSB3 and a fresh state folder
+''' for the dialog tests, and stops it when they are done. Mono must run with LD_PRELOAD set to
+''' stubs/ptyshim/ptyshim.so for the dialogs to open the link.
 ''' </summary>
 Public Class TerminalLink
     Implements IDisposable
 
-    Public ReadOnly Port As String = If(Environment.GetEnvironmentVariable("BCP_LINK"), "/dev/ttyUSB3")
+    Public ReadOnly Port As String = "/dev/ttyUSB3"
     Public ReadOnly State As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-    Private ReadOnly Script As String = Path.GetFullPath("../../../../../stubs/terminal.sh")
+    Private ReadOnly Script As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/terminal.sh")
 
     Public Sub New()
         Process.Start("bash", Script & " " & Port & " " & State).WaitForExit()
@@ -114,5 +114,6 @@ Public Class TerminalLink
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Process.Start("bash", Script & " stop " & State).WaitForExit()
+        Directory.Delete(State, True)
     End Sub
 End Class
