@@ -106,14 +106,13 @@ Public Class TerminalLink
 
     Public ReadOnly Port As String = "/dev/ttyUSB3"
     Public ReadOnly State As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-    Private ReadOnly Script As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/terminal.sh")
 
     Public Sub New()
-        Process.Start("bash", Script & " " & Port & " " & State).WaitForExit()
+        TerminalLinkTests.Script(Port & " " & State)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Process.Start("bash", Script & " stop " & State).WaitForExit()
+        TerminalLinkTests.Script("stop " & State)
         Directory.Delete(State, True)
     End Sub
 End Class

@@ -22,7 +22,7 @@ Public Class TerminalLinkTests
         Directory.Delete(State, True)
     End Sub
 
-    Private Shared Sub Script(ByVal Args As String)
+    Friend Shared Sub Script(ByVal Args As String)
         Dim Info As New Diagnostics.ProcessStartInfo("bash", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/terminal.sh ") & Args)
         Info.UseShellExecute = False
         Info.RedirectStandardOutput = True
