@@ -338,6 +338,7 @@ Partial Class frmMain
         Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
         Me.ToolStripMenuItem4.Size = New System.Drawing.Size(204, 24)
         Me.ToolStripMenuItem4.Text = "Product Key"
+        Me.ToolStripMenuItem4.Visible = False
         '
         'receiveDataToolStripMenuItem
         '

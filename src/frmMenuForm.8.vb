@@ -48,8 +48,9 @@ Partial Public Class frmMenuForm
         End If
         tbCodeID.Controls("TextBox" & IIf(mI = "1", 26, Val(mI) - 36)).Text = mKeyC
         ' The key's box (see CheckBox73_CheckedChanged) is checked as RedrawBarcode checks a box
-        ' whose code is set, since SaveSetting stores only the codes of checked boxes.
-        tbCodeID.Controls("CheckBox" & IIf(mI = "1", "88", Mid("737271596070616263646566676869", Val(mI) * 2 - 89, 2))).Checked = True
+        ' whose code is set, since SaveSetting stores only the codes of checked boxes. Mod 89
+        ' keeps the start above zero for Button1 too, as IIf works out both of its branches.
+        tbCodeID.Controls("CheckBox" & IIf(mI = "1", "88", Mid("737271596070616263646566676869", Val(mI) * 2 Mod 89, 2))).Checked = True
     End Sub
 
     ''' <summary>

@@ -132,18 +132,6 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Public Sub Gs1CodeIdSavedUnderItsOwnBox()
-        TemplateFileTests.StartAsMain()
-        Dim f = OpenEditor()
-        f.CheckBox73.Checked = False
-        f.CheckBox88.Checked = True
-        f.TextBox26.Text = "5D"
-        Assert.True(SaveSetting(f))
-        Assert.Equal(CByte(&H5D), M(53))
-        f.Close()
-    End Sub
-
-    <Fact>
     Public Sub CodeIdKeyRefusesACodeInUse()
         TemplateFileTests.StartAsMain()
         Dim f = OpenEditor()
@@ -157,8 +145,12 @@ Public Class EditorTests
         Click("Enter", "5E")
         f.Button45.PerformClick()
         Assert.Equal("5E", f.TextBox9.Text)
+        Click("Enter", "5F")
+        f.Button1.PerformClick()
+        Assert.Equal("5F", f.TextBox26.Text)
         Assert.True(SaveSetting(f))
         Assert.Equal(CByte(&H5E), M(67))
+        Assert.Equal(CByte(&H5F), M(53))
         f.Close()
     End Sub
 
