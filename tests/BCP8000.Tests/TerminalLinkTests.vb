@@ -1,15 +1,14 @@
 ''' <summary>
-''' The terminal link: each transfer job through ControlBCP8000, and sfrmDownload's own template
-''' transfer, against the terminal stand-in that stubs/terminal.sh starts for each test on its own
-''' link, with its state in a temp folder. Mono must run with LD_PRELOAD set to
-''' stubs/ptyshim/ptyshim.so (which terminal.sh builds) to open the link, and with DISPLAY set.
+''' The terminal link: each transfer job through its own dialog, against the terminal stand-in that
+''' stubs/terminal.sh starts for each test on its own link, with its state in a temp folder. Mono
+''' must run with LD_PRELOAD set to stubs/ptyshim/ptyshim.so (which terminal.sh builds) to open the
+''' link, and with DISPLAY set.
 ''' </summary>
 Public Class TerminalLinkTests
     Implements IDisposable
 
     Private Const Link As String = "/dev/ttyUSB11"
     Private ReadOnly State As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-    Private ReadOnly Ctrl As New ControllerBCP8000.ControlBCP8000 With {.PortName = Link, .BaudRate = 19200}
 
     Public Sub New()
         Directory.CreateDirectory(State)
@@ -22,7 +21,7 @@ Public Class TerminalLinkTests
         Directory.Delete(State, True)
     End Sub
 
-    Friend Shared Sub Script(ByVal Args As String)
+    Private Shared Sub Script(ByVal Args As String)
         Dim Info As New Diagnostics.ProcessStartInfo("bash", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/terminal.sh ") & Args)
         Info.UseShellExecute = False
         Info.RedirectStandardOutput = True
@@ -45,78 +44,136 @@ Public Class TerminalLinkTests
         File.WriteAllBytes(TempFile, Bytes())
     End Function
 
+    ''' <summary>
+    ''' Shows the dialog (its Load lists the ports), picks Port (none if it is not listed) at 19200,
+    ''' types the password, clicks the button of that name and returns the text of the last message
+    ''' box it opens ("" if none). A timer answers each box as a user would: a file dialog gets
+    ''' FileName typed into its name box and Open, a message box is read and closed.
+    ''' </summary>
+    Private Function Run(ByVal f As Form, ByVal Button As String, Optional ByVal Password As String = "          ", Optional ByVal FileName As String = "", Optional ByVal Port As String = Link) As String
+        Dim Shown As String = ""
+        Dim t As New Timer With {.Interval = 100}
+        f.Show()
+        With CType(f.Controls("cbbCOMPorts"), ComboBox)
+            .SelectedIndex = .FindStringExact(Port)
+        End With
+        CType(f.Controls("ComboBox1"), ComboBox).Text = "19200"
+        f.Controls("tbPassword").Text = Password
+        AddHandler t.Tick, Sub()
+                               Dim Box As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                               If Box Is f Or Not Box.Modal Then Exit Sub
+                               Dim Text = Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                               If Text Is Nothing Then
+                                   Box.ActiveControl.Text = FileName
+                                   CType(Box.AcceptButton, Button).PerformClick()
+                               Else
+                                   Shown = Text.GetValue(Box)
+                                   Box.Close()
+                               End If
+                           End Sub
+        t.Start()
+        CType(f.Controls.Find(Button, True)(0), Button).PerformClick()
+        t.Stop()
+        Return Shown
+    End Function
+
     <Fact>
-    Public Sub ReceiveDataGetsTheCollectedRecords()
-        Dim Data() As Byte = Nothing
-        Assert.True(Ctrl.ReceiveData("", Data))
-        Assert.Equal(Bytes(), Data)
+    Public Sub ReceiveDataWritesTheCollectedRecords()
+        Dim f As New sfrmBrowse
+        f.Show()
+        f.TextBox2.Text = Path.Combine(State, "received.txt")
+        Assert.Equal("OK. ", Run(f, "bnOK"))
+        Assert.Equal(Bytes(), Held("received.txt"))
     End Sub
 
     <Fact>
-    Public Sub DownloadLookupSendsTheFileByteForByte()
-        Assert.True(Ctrl.DownloadLookup("", TempFile(".txt")))
+    Public Sub DownloadLookupSendsThePickedFileByteForByte()
+        Assert.Equal("Transmission Complete. ", Run(New sfrmDownloadLookup, "bnOK", FileName:=TempFile(".txt")))
         Assert.Equal(Bytes(), Held("lookup.txt"))
     End Sub
 
+    ''' <summary>
+    ''' Test sends the pitch; the download sends the clock, the delete flag in its bit 7 of byte 3,
+    ''' then pitch, backlight (255 for always on), power-off, prompt time high byte first and LED.
+    ''' </summary>
     <Fact>
-    Public Sub UpdateKernalSendsTheFileByteForByte()
-        Assert.True(Ctrl.UpdateKernal("", TempFile(".pkb")))
+    Public Sub SettingsSendsWhatTheControlsGive()
+        Dim f As New sfrmSettings
+        f.Show()
+        f.TrackBar1.Value = 200
+        f.CheckBox1.Checked = True
+        f.TrackBar3.Value = 30
+        f.CheckBox3.Checked = True
+        f.TrackBar5.Value = 7
+        Assert.Equal("OK. ", Run(f, "bnOK"))
+        Assert.Equal("200", File.ReadAllText(Path.Combine(State, "pitch.txt")))
+        Assert.Equal("OK. ", Run(f, "Button3"))
+        Dim T() As Byte = Held("settings.bin")
+        Assert.Equal(128, T(3) And 128)
+        Assert.Equal(New Byte() {200, 255, 30, 1, 44, 7}, T.Skip(7))
+    End Sub
+
+    <Fact>
+    Public Sub ChangePasswordLeavesTheNewOneOnTheTerminal()
+        Dim f As New sfrmPassword
+        f.Show()
+        f.tbNewPassword.Text = "1234"
+        f.tbConfirmPassword.Text = "1234"
+        Assert.Equal("OK. ", Run(f, "bnOK"))
+        Assert.Equal("1234      ", File.ReadAllText(Path.Combine(State, "password")))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateKernelSendsThePickedFileByteForByte()
+        Assert.Equal("OK. ", Run(New sfrmUpdate, "bnOK", FileName:=TempFile(".pkb")))
         Assert.Equal(Bytes(), Held("kernel.pkb"))
     End Sub
 
     <Fact>
-    Public Sub SettingsSendsThirteenBytes()
-        Assert.True(Ctrl.Settings("", "0102030405060708090A0B0CFF"))
-        Assert.Equal(New Byte() {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 255}, Held("settings.bin"))
+    Public Sub KernelVersionShowsWhatTheTerminalHolds()
+        Dim f As New sfrmKernelVersion
+        File.WriteAllText(Path.Combine(State, "version.txt"), "3.41")
+        Assert.Equal("", Run(f, "bnOK"))
+        Assert.Equal("3.41", f.tbVersion.Text)
     End Sub
 
     <Fact>
-    Public Sub TestBuzzerSendsThePitch()
-        Assert.True(Ctrl.TestBuzzer("", 200))
-        Assert.Equal("200", File.ReadAllText(Path.Combine(State, "pitch.txt")))
+    Public Sub ProductKeyShowsWhatTheTerminalHolds()
+        Dim f As New ProductKey
+        File.WriteAllText(Path.Combine(State, "productkey.txt"), "7Q2M-81XC-40PL-Z9RT")
+        Assert.Equal("", Run(f, "bnOK"))
+        Assert.Equal("7Q2M-81XC-40PL-Z9RT", f.tbProductKey.Text)
     End Sub
 
     <Fact>
-    Public Sub ChangePasswordMakesTheOldOneFail()
-        Dim Version As String = ""
-        Assert.True(Ctrl.ChangePassword("", "1234"))
-        Assert.False(Ctrl.ReadKernelVersion("", Version))
-        Assert.True(Ctrl.ReadKernelVersion("1234", Version))
+    Public Sub UserIDIsSentToTheTerminal()
+        Dim f As New sfrmUserID
+        f.Show()
+        f.tbUserID.Text = "OPERATOR7"
+        Assert.Equal("OK. ", Run(f, "bnOK"))
+        Assert.Equal("OPERATOR7", File.ReadAllText(Path.Combine(State, "userid.txt")))
     End Sub
 
     <Fact>
-    Public Sub ReadKernelVersionShowsWhatTheTerminalHolds()
-        Dim Version As String = ""
-        File.WriteAllText(Path.Combine(State, "version.txt"), "2.05")
-        Assert.True(Ctrl.ReadKernelVersion("", Version))
-        Assert.Equal("2.05", Version)
+    Public Sub WrongPasswordSendsNoUserID()
+        Dim f As New sfrmUserID
+        File.WriteAllText(Path.Combine(State, "userid.txt"), "OPERATOR1")
+        f.Show()
+        f.tbUserID.Text = "INTRUDER"
+        Assert.Equal("Failed! ", Run(f, "bnOK", "WRONG"))
+        Assert.Equal("OPERATOR1", File.ReadAllText(Path.Combine(State, "userid.txt")))
     End Sub
 
     <Fact>
-    Public Sub ReadProductKeyShowsWhatTheTerminalHolds()
-        Dim Key As String = ""
-        File.WriteAllText(Path.Combine(State, "productkey.txt"), "AB12-CD34")
-        Assert.True(Ctrl.ReadProductKey("", Key))
-        Assert.Equal("AB12-CD34", Key)
+    Public Sub WrongPasswordShowsNoKernelVersion()
+        Dim f As New sfrmKernelVersion
+        Assert.Equal("Failed! ", Run(f, "bnOK", "WRONG"))
+        Assert.Equal("", f.tbVersion.Text)
     End Sub
 
     <Fact>
-    Public Sub WriteUserIDSendsTheID()
-        Assert.True(Ctrl.WriteUserID("", "ID-42"))
-        Assert.Equal("ID-42", File.ReadAllText(Path.Combine(State, "userid.txt")))
-    End Sub
-
-    <Fact>
-    Public Sub WrongPasswordIsRefusedAndChangesNothing()
-        Assert.False(Ctrl.ChangePassword("wrong", "1234"))
-        Assert.Equal(Space(10), File.ReadAllText(Path.Combine(State, "password")))
-    End Sub
-
-    <Fact>
-    Public Sub PortThatWillNotOpenFails()
-        Dim Data() As Byte = Nothing
-        Ctrl.PortName = "/dev/ttyUSB19"
-        Assert.False(Ctrl.ReceiveData("", Data))
+    Public Sub PortThatWillNotOpenGivesTheLinkMessage()
+        Assert.StartsWith("Communications failed to establish.", Run(New ProductKey, "bnOK", Port:=""))
     End Sub
 
     ''' <summary>
@@ -125,28 +182,21 @@ Public Class TerminalLinkTests
     ''' message boxes are closed as they appear.
     ''' </summary>
     Private Sub ClickDownload(ByVal Password As String)
-        Dim i As Integer, Closer As New Timer With {.Interval = 100, .Enabled = True}
-        For i = 0 To 9
-            BCP8000.Module1.dMenu(i) = New BCP8000.MenuArchive
-            BCP8000.Module1.dForm(i) = New BCP8000.FormArchive
-        Next
-        For i = 0 To 2
-            BCP8000.Module1.dLookup(i) = New BCP8000.LookupArchive
-        Next
-        Assert.True(BCP8000.Module1.SetDefaultVal())
-        BCP8000.Module1.dMenu(0).Caption = "STOCK TAKING"
-        BCP8000.Module1.dForm(0).Prompt(0) = "Item No."
-        BCP8000.Module1.MyCOMPort = Link
-        BCP8000.Module1.mPassword = Password
-        BCP8000.Module1.mPswdM = True
-        AddHandler Closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(W) Not TypeOf W Is BCP8000.sfrmDownload).ToList().ForEach(Sub(W) W.Close())
-        Dim Dialog As New BCP8000.sfrmDownload
+        Dim Closer As New Timer With {.Interval = 100, .Enabled = True}
+        TemplateFileTests.StartAsMain()
+        dMenu(0).Caption = "STOCK TAKING"
+        dForm(0).Prompt(0) = "Item No."
+        MyCOMPort = Link
+        mPassword = Password
+        mPswdM = True
+        AddHandler Closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(W) Not TypeOf W Is sfrmDownload).ToList().ForEach(Sub(W) W.Close())
+        Dim Dialog As New sfrmDownload
         Dialog.Show()
         Dialog.bnOK.PerformClick()
         Closer.Stop()
         Dialog.Dispose()
-        BCP8000.Module1.mPassword = Space(10)
-        BCP8000.Module1.mPswdM = False
+        mPassword = Space(10)
+        mPswdM = False
     End Sub
 
     ''' <summary>
@@ -164,7 +214,7 @@ Public Class TerminalLinkTests
         Assert.Equal(12366, T.Length)
         Assert.Equal(Text.Encoding.ASCII.GetBytes("STOCK TAKING"), T.Skip(1).Take(12))
         Assert.Equal(Text.Encoding.ASCII.GetBytes("Item No."), T.Skip(2114).Take(8))
-        Assert.Equal(BCP8000.Module1.M, T.Skip(10163).Take(128))
+        Assert.Equal(M, T.Skip(10163).Take(128))
     End Sub
 
     <Fact>
