@@ -1,105 +1,26 @@
+''' <summary>
+''' Download > Product Key: the Kernel Version dialog, reading and showing the terminal's product
+''' key instead.
+''' </summary>
 Public Class ProductKey
-    Private ctrlBCP As New ControllerBCP8000.ControlBCP8000
-
-    Private Sub ProductKey_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim lCurComPorts As Integer
-        Dim lFound As Boolean = False
-
-        ' Any culture other than these two keeps the English text set in the designer.
-        Select Case My.Application.Culture.EnglishName
-            Case "Chinese (Taiwan)"
-                Me.Label1.Text = "COM 接口:"
-                Me.Label8.Text = "傳輸速率:"
-                Me.Label2.Text = "          請輸入密碼:"
-                Me.Label3.Text = "產品金鑰:"
-                Me.bnOK.Text = "讀取"
-                Me.bnCancel.Text = "取消"
-            Case "Chinese (People's Republic of China)"
-                Me.Label1.Text = "COM 接口:"
-                Me.Label8.Text = "传输速率:"
-                Me.Label2.Text = "          请输入密码:"
-                Me.Label3.Text = "产品密钥:"
-                Me.bnOK.Text = "读取"
-                Me.bnCancel.Text = "取消"
-        End Select
-
-        ' The password box is prefilled from mPassword only when mPswdM is set.
-        Me.tbPassword.Text = IIf(mPswdM, mPassword, "")
-        Me.tbProductKey.Text = ""
-
-        Me.cbbCOMPorts.Items.Clear()
-        For lCurComPorts = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            Me.cbbCOMPorts.Items.Add(My.Computer.Ports.SerialPortNames(lCurComPorts))
-            If My.Computer.Ports.SerialPortNames(lCurComPorts) = MyCOMPort Then
-                lFound = True
-            End If
-        Next
-
-        ' Selects the saved port if it is still listed, otherwise the first port. Setting Text
-        ' raises SelectedIndexChanged, which writes the choice back to MyCOMPort.
-        If My.Computer.Ports.SerialPortNames.Count > 0 Then
-            Me.cbbCOMPorts.Text = IIf(lFound, _
-                                      IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), _
-                                      My.Computer.Ports.SerialPortNames(0))
-        End If
-
-        Me.ComboBox1.Text = cBaudRate.ToString
-    End Sub
-
-    Private Sub bnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnCancel.Click
-        Me.Close()
-    End Sub
+    Inherits sfrmKernelVersion
 
     ''' <summary>
-    ''' Checks that the port opens, then reads the product key from the terminal and shows it.
+    ''' Runs after sfrmKernelVersion's Load, so these captions replace the kernel version ones.
     ''' </summary>
-    Private Sub bnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnOK.Click
-        Dim Key As String = ""
-        Try
-            If SerialPort1.IsOpen Then SerialPort1.Close()
-            With SerialPort1
-                .PortName = Me.cbbCOMPorts.Text
-                .BaudRate = cBaudRate
-                .Parity = IO.Ports.Parity.None
-                .DataBits = 8
-                .StopBits = IO.Ports.StopBits.One
-            End With
-            SerialPort1.Open()
-        Catch ex As Exception
-            Select Case My.Application.Culture.EnglishName
-                Case "Chinese (Taiwan)"
-                    MsgBox("無法建立連線！   " & vbCrLf & "請檢查連接線路以及  " & vbCrLf & "確認 BCP-8000 是否正常開機與設定。", MsgBoxStyle.Information, "Download AP Template")
-                Case "Chinese (People's Republic of China)"
-                    MsgBox("无法建立联机！   " & vbCrLf & "请检查连接线路以及  " & vbCrLf & "确认 BCP-8000 是否正常开机与设定。", MsgBoxStyle.Information, "Download AP Template")
-                Case Else
-                    MsgBox("Communications failed to establish.   " & vbCrLf & "Check physical connections and  " & vbCrLf & "make sure BCP-8000 is powered up.", MsgBoxStyle.Information, "Download AP Template")
-            End Select
-            If SerialPort1.IsOpen Then SerialPort1.Close()
-            Exit Sub
-        End Try
-        SerialPort1.Close()
-
-        ctrlBCP.PortName = Me.cbbCOMPorts.Text
-        ctrlBCP.BaudRate = Val(Me.ComboBox1.Text)
-        If ctrlBCP.ReadProductKey(Me.tbPassword.Text, Key) Then
-            Me.tbProductKey.Text = Key
-        Else
-            Select Case My.Application.Culture.EnglishName
-                Case "Chinese (Taiwan)"
-                    MsgBox("失敗！ ")
-                Case "Chinese (People's Republic of China)"
-                    MsgBox("失败！ ")
-                Case Else
-                    MsgBox("Failed! ")
-            End Select
-        End If
+    Private Sub ProductKey_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.Text = "Product Key"
+        Select Case My.Application.Culture.EnglishName
+            Case "Chinese (Taiwan)"
+                Me.Label3.Text = "產品金鑰:"
+            Case "Chinese (People's Republic of China)"
+                Me.Label3.Text = "产品密钥:"
+            Case Else
+                Me.Label3.Text = "Product Key :"
+        End Select
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        cBaudRate = Val(ComboBox1.Text)
-    End Sub
-
-    Private Sub cbbCOMPorts_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbbCOMPorts.SelectedIndexChanged
-        MyCOMPort = Me.cbbCOMPorts.Text
-    End Sub
+    Protected Overrides Function Read(ByVal Password As String, ByRef Value As String) As Boolean
+        Return ctrlBCP.ReadProductKey(Password, Value)
+    End Function
 End Class

@@ -26,7 +26,7 @@ Partial Class sfrmKernelVersion
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.cbbCOMPorts = New System.Windows.Forms.ComboBox()
-        Me.tbVersion = New System.Windows.Forms.TextBox()
+        Me.tbValue = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
@@ -98,14 +98,14 @@ Partial Class sfrmKernelVersion
         Me.cbbCOMPorts.Size = New System.Drawing.Size(98, 23)
         Me.cbbCOMPorts.TabIndex = 13
         '
-        'tbVersion
+        'tbValue
         '
-        Me.tbVersion.Location = New System.Drawing.Point(140, 96)
-        Me.tbVersion.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.tbVersion.ReadOnly = True
-        Me.tbVersion.Name = "tbVersion"
-        Me.tbVersion.Size = New System.Drawing.Size(163, 21)
-        Me.tbVersion.TabIndex = 20
+        Me.tbValue.Location = New System.Drawing.Point(140, 96)
+        Me.tbValue.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.tbValue.ReadOnly = True
+        Me.tbValue.Name = "tbValue"
+        Me.tbValue.Size = New System.Drawing.Size(163, 21)
+        Me.tbValue.TabIndex = 20
         '
         'Label3
         '
@@ -149,7 +149,7 @@ Partial Class sfrmKernelVersion
         Me.ControlBox = False
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.Label8)
-        Me.Controls.Add(Me.tbVersion)
+        Me.Controls.Add(Me.tbValue)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.bnCancel)
         Me.Controls.Add(Me.bnOK)
@@ -177,7 +177,7 @@ Partial Class sfrmKernelVersion
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents cbbCOMPorts As System.Windows.Forms.ComboBox
-    Friend WithEvents tbVersion As System.Windows.Forms.TextBox
+    Friend WithEvents tbValue As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox

@@ -1,5 +1,9 @@
+''' <summary>
+''' Download > Kernel Version: reads the kernel version from the terminal and shows it. ProductKey
+''' is this dialog reading the product key instead (Read).
+''' </summary>
 Public Class sfrmKernelVersion
-    Private ctrlBCP As New ControllerBCP8000.ControlBCP8000
+    Protected ctrlBCP As New ControllerBCP8000.ControlBCP8000
 
     Private Sub sfrmKernelVersion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim lCurComPorts As Integer
@@ -25,7 +29,7 @@ Public Class sfrmKernelVersion
 
         ' The password box is prefilled from mPassword only when mPswdM is set.
         Me.tbPassword.Text = IIf(mPswdM, mPassword, "")
-        Me.tbVersion.Text = ""
+        Me.tbValue.Text = ""
 
         Me.cbbCOMPorts.Items.Clear()
         For lCurComPorts = 0 To My.Computer.Ports.SerialPortNames.Count - 1
@@ -51,10 +55,10 @@ Public Class sfrmKernelVersion
     End Sub
 
     ''' <summary>
-    ''' Checks that the port opens, then reads the kernel version from the terminal and shows it.
+    ''' Checks that the port opens, then reads the value (Read) from the terminal and shows it.
     ''' </summary>
     Private Sub bnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnOK.Click
-        Dim Version As String = ""
+        Dim Value As String = ""
         Try
             If SerialPort1.IsOpen Then SerialPort1.Close()
             With SerialPort1
@@ -81,8 +85,8 @@ Public Class sfrmKernelVersion
 
         ctrlBCP.PortName = Me.cbbCOMPorts.Text
         ctrlBCP.BaudRate = Val(Me.ComboBox1.Text)
-        If ctrlBCP.ReadKernelVersion(Me.tbPassword.Text, Version) Then
-            Me.tbVersion.Text = Version
+        If Read(Me.tbPassword.Text, Value) Then
+            Me.tbValue.Text = Value
         Else
             Select Case My.Application.Culture.EnglishName
                 Case "Chinese (Taiwan)"
@@ -94,6 +98,10 @@ Public Class sfrmKernelVersion
             End Select
         End If
     End Sub
+
+    Protected Overridable Function Read(ByVal Password As String, ByRef Value As String) As Boolean
+        Return ctrlBCP.ReadKernelVersion(Password, Value)
+    End Function
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         cBaudRate = Val(ComboBox1.Text)

@@ -134,7 +134,7 @@ Public Class TerminalLinkTests
         Dim f As New sfrmKernelVersion
         File.WriteAllText(Path.Combine(State, "version.txt"), "3.41")
         Assert.Equal("", Run(f, "bnOK"))
-        Assert.Equal("3.41", f.tbVersion.Text)
+        Assert.Equal("3.41", f.tbValue.Text)
     End Sub
 
     <Fact>
@@ -142,7 +142,7 @@ Public Class TerminalLinkTests
         Dim f As New ProductKey
         File.WriteAllText(Path.Combine(State, "productkey.txt"), "7Q2M-81XC-40PL-Z9RT")
         Assert.Equal("", Run(f, "bnOK"))
-        Assert.Equal("7Q2M-81XC-40PL-Z9RT", f.tbProductKey.Text)
+        Assert.Equal("7Q2M-81XC-40PL-Z9RT", f.tbValue.Text)
     End Sub
 
     <Fact>
@@ -168,7 +168,7 @@ Public Class TerminalLinkTests
     Public Sub WrongPasswordShowsNoKernelVersion()
         Dim f As New sfrmKernelVersion
         Assert.Equal("Failed! ", Run(f, "bnOK", "WRONG"))
-        Assert.Equal("", f.tbVersion.Text)
+        Assert.Equal("", f.tbValue.Text)
     End Sub
 
     <Fact>
