@@ -178,25 +178,13 @@ Public Class TerminalLinkTests
 
     ''' <summary>
     ''' Download > Program as the user starts it: the template from Default.mag with menu 0's
-    ''' caption and form 0's first prompt set, sfrmDownload shown with Password, and its OK clicked;
-    ''' message boxes are closed as they appear.
+    ''' caption and form 0's first prompt set, then sfrmDownload through Run with Password.
     ''' </summary>
     Private Sub ClickDownload(ByVal Password As String)
-        Dim Closer As New Timer With {.Interval = 100, .Enabled = True}
         TemplateFileTests.StartAsMain()
         dMenu(0).Caption = "STOCK TAKING"
         dForm(0).Prompt(0) = "Item No."
-        MyCOMPort = Link
-        mPassword = Password
-        mPswdM = True
-        AddHandler Closer.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(W) Not TypeOf W Is sfrmDownload).ToList().ForEach(Sub(W) W.Close())
-        Dim Dialog As New sfrmDownload
-        Dialog.Show()
-        Dialog.bnOK.PerformClick()
-        Closer.Stop()
-        Dialog.Dispose()
-        mPassword = Space(10)
-        mPswdM = False
+        Run(New sfrmDownload, "bnOK", Password)
     End Sub
 
     ''' <summary>
