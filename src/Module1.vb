@@ -125,10 +125,11 @@ Module Module1
         Dim FS As String
         ' MyAppPath is not yet set when Main calls this, so the path is just "Default.mag",
         ' resolved against the current directory.
+        If Not My.Computer.FileSystem.FileExists(MyAppPath + "Default.mag") Then Return False
         FS = My.Computer.FileSystem.ReadAllText(MyAppPath + "Default.mag").ToString
         Dim FE As Boolean = False
         ' Only a Default.mag of exactly 9114 characters is parsed, and any other length returns
-        ' False so Main stops. A missing file raises from ReadAllText before this check.
+        ' False so Main stops, as a missing file does above.
         If Len(FS) = 9114 Then
             For i = 0 To 9
                 dMenu(i).Esc = Val("&H" + Left(FS, 2))
@@ -382,9 +383,9 @@ Module Module1
             Next j
         Next i
 
-        ' The test is case-sensitive: only names ending in lower-case "apg" take M from the file.
-        ' For any other file the 128 M tokens are still skipped, but M is reset from N.
-        If mFileName.Substring(mFileName.Length - 3, 3) = "apg" Then
+        ' The test ignores case: only names ending in "apg" take M from the file. For any other
+        ' file the 128 M tokens are still skipped, but M is reset from N.
+        If mFileName.Substring(mFileName.Length - 3, 3).ToUpper = "APG" Then
             For i = 0 To 127
                 M(i) = Val("&H" + Left(FS, 2))
                 FS = Right(FS, Len(FS) - 3)

@@ -123,8 +123,10 @@ Public Class frmMain
     ''' wrapping from 6 back to 1.
     ''' </summary>
     Private Sub btDownArrow_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btDownArrow.MouseDown
-        btDownArrow.Left = btDownArrow.Left + 1
-        btDownArrow.Top = btDownArrow.Top + 1
+        If e.Button = MouseButtons.Left Then
+            btDownArrow.Left = btDownArrow.Left + 1
+            btDownArrow.Top = btDownArrow.Top + 1
+        End If
         If MenuID = 6 Then
             MenuID = 1
         Else
@@ -147,8 +149,10 @@ Public Class frmMain
     ''' back to 6.
     ''' </summary>
     Private Sub btUpArrow_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btUpArrow.MouseDown
-        btUpArrow.Left = btUpArrow.Left + 1
-        btUpArrow.Top = btUpArrow.Top + 1
+        If e.Button = MouseButtons.Left Then
+            btUpArrow.Left = btUpArrow.Left + 1
+            btUpArrow.Top = btUpArrow.Top + 1
+        End If
         If MenuID = 1 Then
             MenuID = 6
         Else
@@ -167,8 +171,10 @@ Public Class frmMain
     ''' The power key looks pressed like the other keys and opens the program's menu at the key.
     ''' </summary>
     Private Sub btPower_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        btPower.Left = btPower.Left + 1
-        btPower.Top = btPower.Top + 1
+        If e.Button = MouseButtons.Left Then
+            btPower.Left = btPower.Left + 1
+            btPower.Top = btPower.Top + 1
+        End If
         PopupMenuStrip.Show(btPower, e.Location)
     End Sub
     Private Sub btPower_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btPower.MouseUp
@@ -185,7 +191,7 @@ Public Class frmMain
 
         '＊＊＊ Save Settings
         '=======================================================
-        My.Settings.mPassword = mPassword
+        My.Settings.mPassword = IIf(mPswdM, mPassword, "")
         My.Settings.mPswdM = mPswdM
         My.Settings.mBaudRate = cBaudRate
         My.Settings.mComPort = MyCOMPort
@@ -421,8 +427,10 @@ Public Class frmMain
         ShowMenuItem(MenuID)
     End Sub
     Private Sub btEnter_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btEnter.MouseDown
-        btEnter.Left = btEnter.Left + 1
-        btEnter.Top = btEnter.Top + 1
+        If e.Button = MouseButtons.Left Then
+            btEnter.Left = btEnter.Left + 1
+            btEnter.Top = btEnter.Top + 1
+        End If
     End Sub
     Private Sub btEnter_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btEnter.MouseUp
         If e.Button = MouseButtons.Left Then
@@ -451,19 +459,19 @@ Public Class frmMain
             myCulture = My.Application.Culture.EnglishName
             If myCulture = "Chinese (Taiwan)" Then
                 If MsgBox("儲存目前的程式 ?(Y/N) ", MsgBoxStyle.YesNo, "Aplication Generation") = MsgBoxResult.Yes Then
-                    My.Settings.mPassword = mPassword
+                    My.Settings.mPassword = IIf(mPswdM, mPassword, "")
                     My.Settings.mPswdM = mPswdM
                     SaveSettings(WrFile)
                 End If
             ElseIf myCulture = "Chinese (People's Republic of China)" Then
                 If MsgBox("储存目前的程序?(Y/N) ", MsgBoxStyle.YesNo, "Aplication Generation") = MsgBoxResult.Yes Then
-                    My.Settings.mPassword = mPassword
+                    My.Settings.mPassword = IIf(mPswdM, mPassword, "")
                     My.Settings.mPswdM = mPswdM
                     SaveSettings(WrFile)
                 End If
             Else
                 If MsgBox("Save Current Program ?(Y/N) ", MsgBoxStyle.YesNo, "Aplication Generation") = MsgBoxResult.Yes Then
-                    My.Settings.mPassword = mPassword
+                    My.Settings.mPassword = IIf(mPswdM, mPassword, "")
                     My.Settings.mPswdM = mPswdM
                     SaveSettings(WrFile)
                 End If

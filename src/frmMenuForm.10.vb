@@ -164,6 +164,8 @@ Partial Public Class frmMenuForm
         CheckBox78.Checked = IIf((M(7) And 8) = 8, True, False)
         CheckBox77.Checked = IIf((M(4) And 4) = 4, True, False)
         RadioButton4.Checked = IIf((M(7) And &H20) = 0, True, False)
+        RadioButton3.Checked = Not RadioButton4.Checked
+        CheckBox80_CheckedChanged(CheckBox80, EventArgs.Empty)
         TextBox4.Text = IIf(M(19) < 16, "0", "") + Hex(M(19)) + IIf(M(20) < 16, "0", "") + Hex(M(20))
         TextBox3.Text = IIf(M(19) < 16, "0", "") + Hex(M(19)) + IIf(M(20) < 16, "0", "") + Hex(M(20)) + IIf(M(21) < 16, "0", "") + Hex(M(21))
         CheckBox83.Checked = IIf((M(2) And 8) = 8, True, False)
@@ -171,6 +173,8 @@ Partial Public Class frmMenuForm
         CheckBox81.Checked = IIf((M(7) And &H40) = &H40, True, False)
 
         RadioButton6.Checked = IIf((M(8) And &H1) = 0, True, False)
+        RadioButton5.Checked = Not RadioButton6.Checked
+        CheckBox83_CheckedChanged(CheckBox83, EventArgs.Empty)
         TextBox6.Text = IIf(M(22) < 16, "0", "") + Hex(M(22)) + IIf(M(23) < 16, "0", "") + Hex(M(23))
         TextBox5.Text = IIf(M(22) < 16, "0", "") + Hex(M(22)) + IIf(M(23) < 16, "0", "") + Hex(M(23)) + IIf(M(24) < 16, "0", "") + Hex(M(24))
 
@@ -179,6 +183,8 @@ Partial Public Class frmMenuForm
         CheckBox84.Checked = IIf((M(8) And 2) = 2, True, False)
 
         RadioButton8.Checked = IIf((M(8) And &H8) = 0, True, False)
+        RadioButton7.Checked = Not RadioButton8.Checked
+        CheckBox86_CheckedChanged(CheckBox86, EventArgs.Empty)
         TextBox8.Text = IIf(M(25) < 16, "0", "") + Hex(M(25)) + IIf(M(26) < 16, "0", "") + Hex(M(26))
         TextBox7.Text = IIf(M(25) < 16, "0", "") + Hex(M(25)) + IIf(M(26) < 16, "0", "") + Hex(M(26)) + IIf(M(27) < 16, "0", "") + Hex(M(27))
 
@@ -194,8 +200,8 @@ Partial Public Class frmMenuForm
 
     ''' <summary>
     ''' Handles Click, not CheckedChanged, so setting RadioButton6.Checked in RedrawBarcode does not
-    ''' rerun this. The enable state changes only when the operator clicks. Enables the two-byte
-    ''' field and greys out the three-byte one. Image 1 marks the active button.
+    ''' rerun this; RedrawBarcode sets the enable state through CheckBox83_CheckedChanged. Enables
+    ''' the two-byte field and greys out the three-byte one. Image 1 marks the active button.
     ''' </summary>
     Private Sub RadioButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.Click
         TextBox6.Enabled = True

@@ -93,7 +93,7 @@ Partial Public Class frmMenuForm
             ' rewritten in canonical form: typing "065" ends as "65".
             tbV1.Text = Asc(tbC1.Text).ToString
         Else
-            tbC1.Text = ""
+            tbV1.Text = ""
         End If
     End Sub
     
@@ -104,7 +104,7 @@ Partial Public Class frmMenuForm
         If tbC2.Text <> "" Then
             tbV2.Text = Asc(tbC2.Text).ToString
         Else
-            tbC2.Text = ""
+            tbV2.Text = ""
         End If
     End Sub
     

@@ -214,7 +214,7 @@ Public Class sfrmBrowse
             End If
         Next
         ' If the saved port is not present or is empty, the first listed port is used instead.
-        cbbCOMPorts.Text = IIf(mExist = True, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
+        If My.Computer.Ports.SerialPortNames.Count > 0 Then cbbCOMPorts.Text = IIf(mExist = True, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
         ComboBox1.Text = cBaudRate.ToString
 
 

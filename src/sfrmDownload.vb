@@ -35,8 +35,8 @@ Public Class sfrmDownload
             If My.Computer.Ports.SerialPortNames(i) = MyCOMPort Then bFound = True
         Next
         ' IIf evaluates all of its arguments, so SerialPortNames(0) is read even when the saved
-        ' port is found. With no serial ports this throws during Load.
-        Me.cbbCOMPorts.Text = IIf(bFound, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
+        ' port is found; with no serial ports the box is left empty.
+        If My.Computer.Ports.SerialPortNames.Count > 0 Then Me.cbbCOMPorts.Text = IIf(bFound, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
 
         ' On a DropDownList this selects the matching item, and SelectedIndexChanged writes the
         ' rate back to cBaudRate. A rate not in the list leaves nothing selected.
@@ -537,13 +537,16 @@ Public Class sfrmDownload
                                    System.Text.Encoding.GetEncoding("Windows-1250"), _
                                    mChar)
                             ' Clearing the second byte makes the caller treat this as a one-byte
-                            ' code page character.
+                            ' code page character. Convert gives one byte, so the array is widened
+                            ' to two first.
+                            ReDim Preserve outputByte(1)
                             outputByte(1) = &H0
                         Case "Ge"
                             outputByte = System.Text.Encoding.Convert( _
                                    System.Text.Encoding.Unicode, _
                                    System.Text.Encoding.GetEncoding("Windows-1252"), _
                                    mChar)
+                            ReDim Preserve outputByte(1)
                             outputByte(1) = &H0
                         Case Else
                             ' No code page is chosen for this culture, so the character goes out
@@ -553,6 +556,9 @@ Public Class sfrmDownload
                             ConvertCode = outputByte
                     End Select
             End Select
+            ' A character that the code page lacks, or holds in one byte, converts to one byte; the
+            ' second is then 0, so the caller stores one.
+            ReDim Preserve outputByte(1)
         Else
             outputByte(1) = &H0
             outputByte(0) = mT

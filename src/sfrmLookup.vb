@@ -19,7 +19,7 @@ Public Class sfrmLookup
                 End Select
                 tbFixDataLength.Focus()
                 Exit Sub
-            ElseIf Val(tbFixDataLength.Text) = 0 Then
+            ElseIf Val(tbFixDataLength.Text) <= 0 Then
                 Select Case My.Application.Culture.EnglishName
                     Case "Chinese (Taiwan)"
                         MsgBox("固定資料長度必須 > 0 ")
@@ -136,15 +136,15 @@ Public Class sfrmLookup
             cbAddPrefix.Enabled = True
             cbAddSurfix.Enabled = True
         End If
-        ' This runs last, so its Enabled values override those set by mFix and by the check
-        ' handlers above.
+        ' This runs last, so its Enabled values override those set by the check handlers above;
+        ' mFix still keeps the prefix and suffix boxes off.
         If cbInitValue.Checked Then
             cbFixdata.Enabled = True
             tbFixDataLength.Enabled = True
             cbxAlign.Enabled = True
-            cbAddPrefix.Enabled = True
+            cbAddPrefix.Enabled = Not mFix
             tbPrefix.Enabled = True
-            cbAddSurfix.Enabled = True
+            cbAddSurfix.Enabled = Not mFix
             tbSurfix.Enabled = True
         Else
             cbFixdata.Enabled = False
@@ -183,9 +183,9 @@ Public Class sfrmLookup
             cbFixdata.Enabled = True
             tbFixDataLength.Enabled = True
             cbxAlign.Enabled = True
-            cbAddPrefix.Enabled = True
+            cbAddPrefix.Enabled = Not mFix
             tbPrefix.Enabled = True
-            cbAddSurfix.Enabled = True
+            cbAddSurfix.Enabled = Not mFix
             tbSurfix.Enabled = True
         Else
             cbFixdata.Enabled = False

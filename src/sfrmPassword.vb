@@ -31,9 +31,9 @@ Public Class sfrmPassword
         If ctrlBCP.ChangePassword(Me.tbPassword.Text, Me.tbNewPassword.Text) = True Then
             mPassword = Trim(Me.tbNewPassword.Text)
             mPswdM = Me.ckbPswdM.Checked
-            ' The new password is saved even when the box is unchecked; on load it is filled in
+            ' The new password is saved only when the box is checked; on load it is filled in
             ' only when mPswdM is true.
-            My.Settings.mPassword = mPassword
+            My.Settings.mPassword = IIf(mPswdM, mPassword, "")
             My.Settings.mPswdM = mPswdM
             My.Settings.Save()
             Me.Close()

@@ -141,8 +141,8 @@ Public Class sfrmProperties
             End If
 
             ' Val returns 0 for text with no leading number, so such text is rejected here along
-            ' with "0".
-            If Val(tbFixDataLength.Text) = 0 Then
+            ' with "0" and negative lengths.
+            If Val(tbFixDataLength.Text) <= 0 Then
                 Select Case My.Application.Culture.EnglishName
                     Case "Chinese (Taiwan)"
                         MsgBox("固定資料長度必須 > 0 ")

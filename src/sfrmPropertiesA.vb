@@ -69,7 +69,7 @@ Public Class sfrmPropertiesA
             If dForm(CurrentForm).Prefix(CurrentLine) = "" Then
                 rbAddPrefixT.Checked = True
                 tbPrefix.Text = ""
-            ElseIf Asc(dForm(CurrentForm).Prefix(CurrentLine).Substring(0, 1)) < 10 Then
+            ElseIf AscW(dForm(CurrentForm).Prefix(CurrentLine).Substring(0, 1)) < 10 Then
                 rbAddPrefixD.Checked = True
                 ' Codes 1 to 3 map back to the yyyymmdd, mmddyyyy and ddmmyyyy entries.
                 cbDateStampP.SelectedIndex = Asc(dForm(CurrentForm).Prefix(CurrentLine).Substring(0, 1)) - 1
@@ -94,7 +94,7 @@ Public Class sfrmPropertiesA
             If dForm(CurrentForm).Suffix(CurrentLine) = "" Then
                 Me.tbSurfix.Text = ""
                 rbAddSuffixT.Checked = True
-            ElseIf Asc(dForm(CurrentForm).Suffix(CurrentLine).Substring(0, 1)) < 10 Then
+            ElseIf AscW(dForm(CurrentForm).Suffix(CurrentLine).Substring(0, 1)) < 10 Then
                 rbAddSuffixD.Checked = True
                 cbDateStampS.SelectedIndex = Asc(dForm(CurrentForm).Suffix(CurrentLine).Substring(0, 1)) - 1
             Else
@@ -150,8 +150,8 @@ Public Class sfrmPropertiesA
     Private Sub button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button1.Click
 
 
-        ' A blank length is rejected here. Zero and negative lengths pass, because only the
-        ' magnitude is checked next.
+        ' A blank length is rejected here, and a negative one next. Zero passes, since the
+        ' length is stored for every line and 0 means none.
         If tbFixDataLength.Text = "" Then
             Dim LocalLanguage As String
             LocalLanguage = My.Application.Culture.EnglishName
@@ -164,7 +164,7 @@ Public Class sfrmPropertiesA
             End If
 
             tbFixDataLength.Focus()
-        ElseIf Math.Abs(Val(tbFixDataLength.Text)) > 32767 Then
+        ElseIf Val(tbFixDataLength.Text) < 0 Or Val(tbFixDataLength.Text) > 32767 Then
             Dim LocalLanguage As String
             LocalLanguage = My.Application.Culture.EnglishName
             If LocalLanguage = "Chinese (Taiwan)" Then

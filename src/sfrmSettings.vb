@@ -35,7 +35,7 @@ Public Class sfrmSettings
                 CheckBox1.Text = "恆亮"
 
                 tpAutoPowerOff.Text = "自動關機時間"
-                Label5.Text = "秒:"
+                Label6.Text = "秒:"
                 CheckBox2.Text = "不動作"
 
                 tpSetRTC.Text = "日期時間"
@@ -69,7 +69,7 @@ Public Class sfrmSettings
                 CheckBox1.Text = "恒亮"
 
                 tpAutoPowerOff.Text = "自动关机时间"
-                Label5.Text = "秒:"
+                Label6.Text = "秒:"
                 CheckBox2.Text = "不动作"
 
                 tpSetRTC.Text = "日期时间"
@@ -99,7 +99,7 @@ Public Class sfrmSettings
         Next
         ' The saved port is used when it is among the ports present. Otherwise the first listed
         ' port is chosen.
-        cbbCOMPorts.Text = IIf(Cp = True, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
+        If My.Computer.Ports.SerialPortNames.Count > 0 Then cbbCOMPorts.Text = IIf(Cp = True, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
         ComboBox1.Text = cBaudRate.ToString
     End Sub
 

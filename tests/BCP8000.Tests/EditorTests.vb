@@ -154,6 +154,48 @@ Public Class EditorTests
         f.Close()
     End Sub
 
+    ''' <summary>
+    ''' A saved three-byte data identifier (M(8) bit 0) selects the three-byte button and field.
+    ''' </summary>
+    <Fact>
+    Public Sub LoadedIdentifierSelectsItsButtonAndField()
+        TemplateFileTests.StartAsMain()
+        Dim Kept = CType(M.Clone(), Byte())
+        M(8) = M(8) Or 1
+        M(2) = M(2) Or 8
+        Dim f = OpenEditor()
+        Assert.True(f.RadioButton5.Checked)
+        Assert.True(f.TextBox5.Enabled)
+        Assert.False(f.TextBox6.Enabled)
+        f.Close()
+        Kept.CopyTo(M, 0)
+    End Sub
+
+    ''' <summary>
+    ''' Under a double-byte code page Asc gives a negative code for such a character.
+    ''' </summary>
+    <Fact>
+    Public Sub DoubleBytePrefixAndSuffixShowAsText()
+        TemplateFileTests.StartAsMain()
+        CurrentForm = 0
+        CurrentLine = 0
+        dForm(0).AddPrefix(0) = 1
+        dForm(0).Prefix(0) = "中"
+        dForm(0).AddSuffix(0) = 1
+        dForm(0).Suffix(0) = "文"
+        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("zh-TW")
+        Try
+            Dim d As New sfrmPropertiesA
+            d.Show()
+            Assert.Equal("中", C(d, "tbPrefix").Text)
+            Assert.Equal("文", C(d, "tbSurfix").Text)
+            d.Close()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
+    End Sub
+
     <Fact>
     Public Sub CancelNoDiscardsEdits()
         TemplateFileTests.StartAsMain()

@@ -38,6 +38,8 @@ Public Class TemplateFileTests
     Public Sub DefaultOfAnotherLengthStopsTheStart()
         Dim dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
         Directory.CreateDirectory(dir)
+        MyAppPath = dir + Path.DirectorySeparatorChar
+        Assert.False(SetDefaultVal())
         File.WriteAllText(Path.Combine(dir, "Default.mag"), File.ReadAllText("Default.mag") + "00,")
         MyAppPath = dir + Path.DirectorySeparatorChar
         Assert.False(SetDefaultVal())

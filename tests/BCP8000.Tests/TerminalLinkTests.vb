@@ -119,8 +119,10 @@ Public Class TerminalLinkTests
         f.Show()
         f.tbNewPassword.Text = "1234"
         f.tbConfirmPassword.Text = "1234"
+        f.ckbPswdM.Checked = False
         Assert.Equal("OK. ", Run(f, "bnOK"))
         Assert.Equal("1234      ", File.ReadAllText(Path.Combine(State, "password")))
+        Assert.Equal("", BCP8000.My.MySettings.Default.mPassword)
     End Sub
 
     <Fact>
@@ -180,9 +182,9 @@ Public Class TerminalLinkTests
     ''' Download > Program as the user starts it: the template from Default.mag with menu 0's
     ''' caption and form 0's first prompt set, then sfrmDownload through Run with Password.
     ''' </summary>
-    Private Sub ClickDownload(ByVal Password As String)
+    Private Sub ClickDownload(ByVal Password As String, Optional ByVal Caption As String = "STOCK TAKING")
         TemplateFileTests.StartAsMain()
-        dMenu(0).Caption = "STOCK TAKING"
+        dMenu(0).Caption = Caption
         dForm(0).Prompt(0) = "Item No."
         Run(New sfrmDownload, "bnOK", Password)
     End Sub
@@ -203,6 +205,30 @@ Public Class TerminalLinkTests
         Assert.Equal(Text.Encoding.ASCII.GetBytes("STOCK TAKING"), T.Skip(1).Take(12))
         Assert.Equal(Text.Encoding.ASCII.GetBytes("Item No."), T.Skip(2114).Take(8))
         Assert.Equal(M, T.Skip(10163).Take(128))
+    End Sub
+
+    ''' <summary>
+    ''' A caption character above 128 goes out in the culture's code page: one byte in German, and
+    ''' "?" in Japanese when Shift-JIS lacks it.
+    ''' </summary>
+    <Fact>
+    Public Sub DownloadProgramSendsCaptionsInTheCulturesCodePage()
+        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            For Each Sent In {New String() {"de-DE", "ÄNDERN", "C4"}, New String() {"ja-JP", "éTAT", "3F"}}
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(Sent(0))
+                File.Delete(Path.Combine(State, "template.bin"))
+                ClickDownload(Space(10), Sent(1))
+                For i = 1 To 50
+                    If File.Exists(Path.Combine(State, "template.bin")) Then Exit For
+                    Threading.Thread.Sleep(100)
+                Next
+                Assert.Equal(CByte("&H" & Sent(2)), Held("template.bin")(1))
+                Assert.Equal(Text.Encoding.ASCII.GetBytes(Sent(1).Substring(1)), Held("template.bin").Skip(2).Take(Sent(1).Length - 1))
+            Next
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
     End Sub
 
     <Fact>
