@@ -136,15 +136,15 @@ Public Class sfrmLookup
             cbAddPrefix.Enabled = True
             cbAddSurfix.Enabled = True
         End If
-        ' This runs last, so its Enabled values override those set by the check handlers above;
-        ' mFix still keeps the prefix and suffix boxes off.
+        ' This runs last, so its Enabled values override those set by mFix and by the check
+        ' handlers above.
         If cbInitValue.Checked Then
             cbFixdata.Enabled = True
             tbFixDataLength.Enabled = True
             cbxAlign.Enabled = True
-            cbAddPrefix.Enabled = Not mFix
+            cbAddPrefix.Enabled = True
             tbPrefix.Enabled = True
-            cbAddSurfix.Enabled = Not mFix
+            cbAddSurfix.Enabled = True
             tbSurfix.Enabled = True
         Else
             cbFixdata.Enabled = False
@@ -183,9 +183,9 @@ Public Class sfrmLookup
             cbFixdata.Enabled = True
             tbFixDataLength.Enabled = True
             cbxAlign.Enabled = True
-            cbAddPrefix.Enabled = Not mFix
+            cbAddPrefix.Enabled = True
             tbPrefix.Enabled = True
-            cbAddSurfix.Enabled = Not mFix
+            cbAddSurfix.Enabled = True
             tbSurfix.Enabled = True
         Else
             cbFixdata.Enabled = False
