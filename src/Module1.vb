@@ -63,7 +63,6 @@ Module Module1
     Public mPassword As String = "          "
     Public mPswdM As Boolean = False
     Public mOpen As Boolean = False
-    Private ei As System.Text.EncodingInfo
     Public cBaudRate As Integer = 19200
     ''' <summary>
     ''' Each is 2 × 8: rows 0–1, and one column per form field 0–7.
@@ -126,8 +125,7 @@ Module Module1
         ' MyAppPath is not yet set when Main calls this, so the path is just "Default.mag",
         ' resolved against the current directory.
         If Not My.Computer.FileSystem.FileExists(MyAppPath + "Default.mag") Then Return False
-        FS = My.Computer.FileSystem.ReadAllText(MyAppPath + "Default.mag").ToString
-        Dim FE As Boolean = False
+        FS = My.Computer.FileSystem.ReadAllText(MyAppPath + "Default.mag")
         ' Only a Default.mag of exactly 9114 characters is parsed, and any other length returns
         ' False so Main stops, as a missing file does above.
         If Len(FS) = 9114 Then
@@ -226,8 +224,8 @@ Module Module1
                     FS = Right(FS, Len(FS) - 3)
                     dForm(i).Align(j) = Val("&H" + Left(FS, 2))
                     FS = Right(FS, Len(FS) - 3)
-                    ' Default.mag carries no property triplets. Every field starts with row 0 at
-                    ' x=0, y=1, z=0 and rows 1 and 2 all zero.
+                    ' The property triplets in Default.mag are not read. Every field starts with
+                    ' row 0 at x=0, y=1, z=0 and rows 1 and 2 all zero.
                     dForm(i).xProperity(0, j) = 0
                     dForm(i).yProperity(0, j) = 1
                     dForm(i).zProperity(0, j) = 0
@@ -253,7 +251,7 @@ Module Module1
             ' alignment pairs.
             FS = Right(FS, Len(FS) - 4)
             For i = 0 To 2
-                dLookup(i).Name = CByte(Val("&H" + Left(FS, 2)))
+                dLookup(i).Name = Val("&H" + Left(FS, 2))
                 FS = Right(FS, Len(FS) - 3)
                 dLookup(i).MemberLength = Val("&H" + Left(FS, 2))
                 FS = Right(FS, Len(FS) - 3)
@@ -301,7 +299,7 @@ Module Module1
         Dim i, j As Integer
         Dim FS As String
         Dim mS As String
-        FS = My.Computer.FileSystem.ReadAllText(mFileName).ToString
+        FS = My.Computer.FileSystem.ReadAllText(mFileName)
         ' The third character is whatever followed the first two-digit token. Files using a
         ' separator other than a comma still parse, and every string is split on that same
         ' character. mR takes it too, so SaveCurrentVal writes the file back with it.
@@ -309,9 +307,9 @@ Module Module1
         mR = mS
         ' This is set after the read, so a missing file or one shorter than three characters
         ' raises to the caller instead of returning False. A later parse error, such as a missing
-        ' separator giving Left a negative length, jumps to L0. Globals filled before the error
-        ' keep their new values.
-        On Error GoTo L0
+        ' separator giving Left a negative length, jumps to ParseError. Globals filled before the
+        ' error keep their new values.
+        On Error GoTo ParseError
         For i = 0 To 9
             dMenu(i).Esc = Val("&H" + Left(FS, 2))
             FS = Right(FS, Len(FS) - 3)
@@ -420,7 +418,7 @@ Module Module1
         Next i
         FS = Right(FS, Len(FS) - 4)
         For i = 0 To 2
-            dLookup(i).Name = CByte(Val("&H" + Left(FS, 2)))
+            dLookup(i).Name = Val("&H" + Left(FS, 2))
             FS = Right(FS, Len(FS) - 3)
             ' MemberLength is stored high byte first, so "01,2C" gives 1 × 256 + 44 = 300.
             dLookup(i).MemberLength = Val("&H" + Left(FS, 2))
@@ -489,7 +487,7 @@ Module Module1
             Next i
         End If
         Return True
-L0:     Return False
+ParseError: Return False
     End Function
     ''' <summary>
     ''' This writes every table as one separated text file and returns False only when the user

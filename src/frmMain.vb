@@ -533,12 +533,12 @@ Public Class frmMain
         OpenFileDialog1.Filter = "BCP8000 (*.apg)|*.apg|BCP7000 (*.bcp)|*.bcp"
         OpenFileDialog1.FileName = ""
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            Dim tmpW As String
+            Dim myCulture As String
             If OpenFileDialog1.FileName = "" Then
                 Exit Sub
             End If
-            ' After a successful load the opened path becomes WrFile, so a later Save writes back
-            ' to it without asking, but with .apg in place of .bcp.
+            ' After a successful load the opened path becomes WrFile, so a later Save writes an .apg
+            ' back to it without asking. A .bcp is saved as .apg.
             If LoadVal(OpenFileDialog1.FileName) = True Then
                 mOpen = True
                 mFirst = True
@@ -547,10 +547,10 @@ Public Class frmMain
                 WrFile = SaveFileDialog1.FileName
                 frmMenuForm.ShowDialog()
             Else
-                tmpW = My.Application.Culture.EnglishName
-                If tmpW = "Chinese (Taiwan)" Then
+                myCulture = My.Application.Culture.EnglishName
+                If myCulture = "Chinese (Taiwan)" Then
                     MsgBox("無法開啟檔案！ ", MsgBoxStyle.Critical, "Open")
-                ElseIf tmpW = "Chinese (People's Republic of China)" Then
+                ElseIf myCulture = "Chinese (People's Republic of China)" Then
                     MsgBox("无法开启档案！", MsgBoxStyle.Critical, "Open")
                 Else
                     MsgBox("Can't open file ! ", MsgBoxStyle.Critical, "Open")
