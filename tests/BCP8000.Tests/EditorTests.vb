@@ -14,7 +14,7 @@ Public Class EditorTests
     End Function
 
     ''' <summary>
-    ''' The editor's control of that name, private ones included.
+    ''' The form's control of that name, private ones included.
     ''' </summary>
     Private Shared Function C(ByVal f As Form, ByVal name As String) As Object
         Return f.Controls.Find(name, True)(0)

@@ -41,7 +41,6 @@ Public Class TemplateFileTests
         MyAppPath = dir + Path.DirectorySeparatorChar
         Assert.False(SetDefaultVal())
         File.WriteAllText(Path.Combine(dir, "Default.mag"), File.ReadAllText("Default.mag") + "00,")
-        MyAppPath = dir + Path.DirectorySeparatorChar
         Assert.False(SetDefaultVal())
     End Sub
 

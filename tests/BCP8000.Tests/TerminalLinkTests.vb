@@ -57,17 +57,17 @@ Public Class TerminalLinkTests
         With CType(f.Controls("cbbCOMPorts"), ComboBox)
             .SelectedIndex = .FindStringExact(Port)
         End With
-        CType(f.Controls("ComboBox1"), ComboBox).Text = "19200"
+        f.Controls("ComboBox1").Text = "19200"
         f.Controls("tbPassword").Text = Password
         AddHandler t.Tick, Sub()
                                Dim Box As Form = Application.OpenForms(Application.OpenForms.Count - 1)
                                If Box Is f Or Not Box.Modal Then Exit Sub
-                               Dim Text = Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                               If Text Is Nothing Then
+                               Dim TextField = Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                               If TextField Is Nothing Then
                                    Box.ActiveControl.Text = FileName
-                                   CType(Box.AcceptButton, Button).PerformClick()
+                                   Box.AcceptButton.PerformClick()
                                Else
-                                   Shown = Text.GetValue(Box)
+                                   Shown = TextField.GetValue(Box)
                                    Box.Close()
                                End If
                            End Sub
