@@ -65,7 +65,7 @@ Public Class sfrmBrowse
         End Try
         SerialPort1.Close()
 
-        If TextBox2.Text = "" Or TextBox2.Text = "" Then
+        If TextBox2.Text = "" Then
 
             Select Case My.Application.Culture.EnglishName
                 Case "Chinese (Taiwan)"
@@ -83,7 +83,7 @@ Public Class sfrmBrowse
             ' The .txt extension is added only when the path has no dot anywhere. For example,
             ' "C:\data\scan" becomes "C:\data\scan.txt", but "C:\my.dir\scan" is kept unchanged.
             If TextBox2.Text.Contains(".") = False Then
-                TextBox2.Text = (TextBox2.Text & ".txt")
+                TextBox2.Text = TextBox2.Text & ".txt"
             End If
             mFileName = TextBox2.Text
 
@@ -132,7 +132,7 @@ Public Class sfrmBrowse
                     If mRes = MsgBoxResult.Yes Then
                         Dim gFileDisplay As New Process
                         With gFileDisplay
-                            .StartInfo.FileName = ("notepad.exe")
+                            .StartInfo.FileName = "notepad.exe"
                             .StartInfo.Arguments = TextBox2.Text
 
                             .Start()
@@ -166,7 +166,7 @@ Public Class sfrmBrowse
                 If mRes = MsgBoxResult.Yes Then
                     Dim gFileDisplay As New Process
                     With gFileDisplay
-                        .StartInfo.FileName = ("notepad.exe")
+                        .StartInfo.FileName = "notepad.exe"
                         .StartInfo.Arguments = TextBox2.Text
                         .Start()
                     End With
@@ -177,7 +177,7 @@ Public Class sfrmBrowse
         End If
     End Sub
 
-    Private Sub sfrmRTM_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub sfrmBrowse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim mExist As Boolean = False
         Dim i As Integer

@@ -51,23 +51,21 @@ Public Class sfrmDownload
     ''' </summary>
     Private Sub bnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnOK.Click
         Dim B2(1) As Byte, B18() As Byte, B50() As Byte, B10() As Byte, B1(0) As Byte, i As Integer, j As Integer, k As Integer, n As Integer
-        Dim d18 As Integer
-        Dim Big5 As System.Text.Encoding = System.Text.Encoding.Unicode
-        Dim EUCJP As System.Text.Encoding = System.Text.Encoding.GetEncoding(0)
+        Dim progress As Integer
 
         ' PortName cannot be changed while the port is open; SerialPort throws
         ' InvalidOperationException.
         If Me.SerialPort1.IsOpen Then Me.SerialPort1.Close()
         Me.SerialPort1.PortName = Me.cbbCOMPorts.Text       '設定通訊埠
 
-        ' 12339 is the sum of every d18 increment below: 2100 for menus, 3, 8060 for forms, 128,
-        ' 160, 480, 69 for lookups, 240 and 1099. If a block's increments change, update this too,
+        ' 12339 is the sum of every progress increment below: 2100 for menus, 3, 8060 for forms,
+        ' 128, 160, 480, 69 for lookups, 240 and 1099. If a block's increments change, update this too,
         ' or setting Value past Maximum throws ArgumentOutOfRangeException and the Catch reports
         ' it as a connection failure.
         ProgressBar1.Maximum = 12339
         ProgressBar1.Value = 0
 
-        d18 = 0
+        progress = 0
 
         Try
             With Me.SerialPort1         '設定通訊參數
@@ -103,8 +101,8 @@ Public Class sfrmDownload
             For i = 0 To 9
                 B1(0) = dMenu(i).Esc
                 Me.SerialPort1.Write(B1, 0, 1)
-                d18 += 1
-                ProgressBar1.Value = d18
+                progress += 1
+                ProgressBar1.Value = progress
                 B18 = New Byte(17) {}
                 k = 0
                 ' Each character takes one or two bytes in B18. A caption that needs more than 18
@@ -124,12 +122,12 @@ Public Class sfrmDownload
                     B18(j) = 0
                 Next j
                 Me.SerialPort1.Write(B18, 0, 18)
-                d18 += 18
-                ProgressBar1.Value = d18
+                progress += 18
+                ProgressBar1.Value = progress
                 B1(0) = dMenu(i).Data
                 Me.SerialPort1.Write(B1, 0, 1)
-                d18 += 1
-                ProgressBar1.Value = d18
+                progress += 1
+                ProgressBar1.Value = progress
                 For j = 0 To 9
                     k = 0
                     For n = 1 To Len(dMenu(i).Item(j))
@@ -149,81 +147,81 @@ Public Class sfrmDownload
                         B18(n) = 0
                     Next n
                     Me.SerialPort1.Write(B18, 0, 18)
-                    d18 += 18
-                    ProgressBar1.Value = d18
+                    progress += 18
+                    ProgressBar1.Value = progress
                     B1(0) = dMenu(i).NextItem(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                 Next
             Next
 
             B1(0) = StartFrom
             Me.SerialPort1.Write(B1, 0, 1)
-            d18 += 1
-            ProgressBar1.Value = d18
+            progress += 1
+            ProgressBar1.Value = progress
 
             B1(0) = Delimiter1
             Me.SerialPort1.Write(B1, 0, 1)
-            d18 += 1
-            ProgressBar1.Value = d18
+            progress += 1
+            ProgressBar1.Value = progress
 
             B1(0) = Delimiter2
             Me.SerialPort1.Write(B1, 0, 1)
-            d18 += 1
-            ProgressBar1.Value = d18
+            progress += 1
+            ProgressBar1.Value = progress
 
             For i = 0 To 9      '前10個Form設定
                 B1(0) = dForm(i).DateStamp
                 Me.SerialPort1.Write(B1, 0, 1)
-                d18 += 1
-                ProgressBar1.Value = d18
+                progress += 1
+                ProgressBar1.Value = progress
 
                 B1(0) = dForm(i).Esc
                 Me.SerialPort1.Write(B1, 0, 1)
-                d18 += 1
-                ProgressBar1.Value = d18
+                progress += 1
+                ProgressBar1.Value = progress
 
                 B1(0) = dForm(i).Lookup
                 Me.SerialPort1.Write(B1, 0, 1)
-                d18 += 1
-                ProgressBar1.Value = d18
+                progress += 1
+                ProgressBar1.Value = progress
 
                 B1(0) = dForm(i).NextItem
                 Me.SerialPort1.Write(B1, 0, 1)
-                d18 += 1
-                ProgressBar1.Value = d18
+                progress += 1
+                ProgressBar1.Value = progress
 
                 B1(0) = dForm(i).Record
                 Me.SerialPort1.Write(B1, 0, 1)
-                d18 += 1
-                ProgressBar1.Value = d18
+                progress += 1
+                ProgressBar1.Value = progress
 
                 B1(0) = dForm(i).TimeStamp
                 Me.SerialPort1.Write(B1, 0, 1)
-                d18 += 1
-                ProgressBar1.Value = d18
+                progress += 1
+                ProgressBar1.Value = progress
                 For j = 0 To 7
                     B1(0) = dForm(i).DataType(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).InputSource(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).LookupField(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).MaxLength(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).MinLength(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                     B18 = New Byte(17) {}
                     k = 0
                     For n = 1 To Len(dForm(i).Prompt(j))
@@ -241,12 +239,12 @@ Public Class sfrmDownload
                         B18(n) = 0
                     Next n
                     Me.SerialPort1.Write(B18, 0, 18)
-                    d18 += 18
-                    ProgressBar1.Value = d18
+                    progress += 18
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).InitValue(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                     B50 = New Byte(49) {}
                     k = 0
                     For n = 1 To Len(dForm(i).InitialValue(j))
@@ -264,12 +262,12 @@ Public Class sfrmDownload
                         B50(n) = 0
                     Next n
                     Me.SerialPort1.Write(B50, 0, 50)
-                    d18 += 50
-                    ProgressBar1.Value = d18
+                    progress += 50
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).AddPrefix(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                     B10 = New Byte(9) {}
                     k = 0
                     For n = 1 To Len(dForm(i).Prefix(j))
@@ -287,12 +285,12 @@ Public Class sfrmDownload
                         B10(n) = 0
                     Next n
                     Me.SerialPort1.Write(B10, 0, 10)
-                    d18 += 10
-                    ProgressBar1.Value = d18
+                    progress += 10
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).AddSuffix(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                     k = 0
                     For n = 1 To Len(dForm(i).Suffix(j))
                         B2 = ConvertCode(AscW(Mid(dForm(i).Suffix(j), n, 1)))
@@ -311,31 +309,31 @@ Public Class sfrmDownload
                         B10(n) = 0
                     Next n
                     Me.SerialPort1.Write(B10, 0, 10)
-                    d18 += 10
-                    ProgressBar1.Value = d18
+                    progress += 10
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).ReadPartialBarcode(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).BarcodeStartPosition(j)
-                    d18 += 1
+                    progress += 1
                     Me.SerialPort1.Write(B1, 0, 1)
-                    ProgressBar1.Value = d18
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).BarcodeMaxLength(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                     B1(0) = dForm(i).AutoENTER(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 1
-                    ProgressBar1.Value = d18
+                    progress += 1
+                    ProgressBar1.Value = progress
                 Next
             Next
 
             ' M is sent as exactly 128 bytes, and the progress count assumes that length.
             Me.SerialPort1.Write(M, 0, 128)
-            d18 += 128
-            ProgressBar1.Value = d18
+            progress += 128
+            ProgressBar1.Value = progress
 
             For i = 0 To 9
                 ' Two bytes per field, 10 forms times 8 fields, giving 160.
@@ -344,8 +342,8 @@ Public Class sfrmDownload
                     Me.SerialPort1.Write(B1, 0, 1)
                     B1(0) = dForm(i).Align(j)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 2
-                    ProgressBar1.Value = d18
+                    progress += 2
+                    ProgressBar1.Value = progress
                 Next
             Next
 
@@ -360,8 +358,8 @@ Public Class sfrmDownload
                             B1(0) = Asc(dForm(i).LeadCode(j).Substring(k, 1))
                         End If
                         Me.SerialPort1.Write(B1, 0, 1)
-                        d18 += 1
-                        ProgressBar1.Value = d18
+                        progress += 1
+                        ProgressBar1.Value = progress
                     Next
                 Next
             Next
@@ -384,10 +382,10 @@ Public Class sfrmDownload
                 Me.SerialPort1.Write(B1, 0, 1)
                 B1(0) = dLookup(i).KeyField
                 Me.SerialPort1.Write(B1, 0, 1)
-                ' Eight bytes are written per table and nine times 3 bytes per field, while d18
-                ' counts 7 and 2. The 69 in Maximum depends on these counts.
-                d18 += 7
-                ProgressBar1.Value = d18
+                ' Eight bytes are written per table and 3 bytes for each of its eight fields, while
+                ' progress counts 7 and 2. The 69 in Maximum depends on these counts.
+                progress += 7
+                ProgressBar1.Value = progress
                 For k = 0 To 7
                     B1(0) = dLookup(i).FieldOffset(k) Mod 256
                     Me.SerialPort1.Write(B1, 0, 1)
@@ -395,8 +393,8 @@ Public Class sfrmDownload
                     Me.SerialPort1.Write(B1, 0, 1)
                     B1(0) = dLookup(i).FieldLength(k)
                     Me.SerialPort1.Write(B1, 0, 1)
-                    d18 += 2
-                    ProgressBar1.Value = d18
+                    progress += 2
+                    ProgressBar1.Value = progress
                 Next
             Next
 
@@ -411,7 +409,7 @@ Public Class sfrmDownload
                         Me.SerialPort1.Write(B1, 0, 1)
                         B1(0) = dForm(i).zProperity(0, j)
                         Me.SerialPort1.Write(B1, 0, 1)
-                        d18 += 3
+                        progress += 3
                     ElseIf dForm(i).DataType(j) = &HD Then
                         B1(0) = dForm(i).xProperity(1, j)
                         Me.SerialPort1.Write(B1, 0, 1)
@@ -419,7 +417,7 @@ Public Class sfrmDownload
                         Me.SerialPort1.Write(B1, 0, 1)
                         B1(0) = dForm(i).zProperity(1, j)
                         Me.SerialPort1.Write(B1, 0, 1)
-                        d18 += 3
+                        progress += 3
                     Else
                         B1(0) = dForm(i).xProperity(2, j)
                         Me.SerialPort1.Write(B1, 0, 1)
@@ -427,9 +425,9 @@ Public Class sfrmDownload
                         Me.SerialPort1.Write(B1, 0, 1)
                         B1(0) = dForm(i).zProperity(2, j)
                         Me.SerialPort1.Write(B1, 0, 1)
-                        d18 += 3
+                        progress += 3
                     End If
-                    ProgressBar1.Value = d18
+                    ProgressBar1.Value = progress
                 Next
             Next
 
@@ -437,8 +435,8 @@ Public Class sfrmDownload
             For i = 0 To 1098
                 B1(0) = &H0
                 Me.SerialPort1.Write(B1, 0, 1)
-                d18 += 1
-                ProgressBar1.Value = d18
+                progress += 1
+                ProgressBar1.Value = progress
             Next
 
             ProgressBar1.Value = ProgressBar1.Maximum
@@ -492,22 +490,22 @@ Public Class sfrmDownload
     ''' with no mapping send "?" (&amp;H3F).
     ''' </summary>
     Private Function ConvertCode(ByVal mT As Integer) As Byte()      '處理國際碼轉換
-        Const jx As Integer = 128
+        Const maxPlainCode As Integer = 128
         Const bufferSizeX As Integer = 2
         ' Low byte first, since Encoding.Unicode is UTF-16 little-endian. For example, U+4E2D
         ' gives mChar = {&H2D, &H4E}.
         Dim mChar As Byte() = New Byte(bufferSizeX - 1) {}
 
-        Dim StrEncoding As String
+        Dim myCulture As String
         Dim outputByte() As Byte = New Byte(1) {}
 
 
         ' Only codes above 128 go through culture conversion; 128 itself is sent as one byte.
-        If mT > jx Then
+        If mT > maxPlainCode Then
             mChar(1) = Int(mT / 256)
             mChar(0) = mT And &HFF
-            StrEncoding = My.Application.Culture.EnglishName
-            Select Case StrEncoding
+            myCulture = My.Application.Culture.EnglishName
+            Select Case myCulture
                 Case "Chinese (Taiwan)"
                     outputByte = System.Text.Encoding.Convert( _
                            System.Text.Encoding.Unicode, _
@@ -553,7 +551,6 @@ Public Class sfrmDownload
                             ' as "?".
                             outputByte(1) = &H0
                             outputByte(0) = &H3F
-                            ConvertCode = outputByte
                     End Select
             End Select
             ' A character that the code page lacks, or holds in one byte, converts to one byte; the

@@ -9,30 +9,24 @@ Public Class sfrmDownloadLookup
     Private Sub bnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnOK.Click
 
 
-        Dim e2 As Exception
         Try
-            ' This body runs exactly once. Exit Do leaves it after a successful open.
-            Do
-                If SerialPort1.IsOpen Then
-                    SerialPort1.Close()
-                End If
+            If SerialPort1.IsOpen Then
+                SerialPort1.Close()
+            End If
 
-                With SerialPort1
-                    .PortName = cbbCOMPorts.Text
-                    ' This uses the shared cBaudRate, while the controller below gets
-                    ' Val(ComboBox1.Text). The two agree only because
-                    ' ComboBox1_SelectedIndexChanged keeps cBaudRate in step with the list.
-                    .BaudRate = cBaudRate
-                    .Parity = IO.Ports.Parity.None
-                    .DataBits = 8
-                    .StopBits = IO.Ports.StopBits.One
-                End With
-                SerialPort1.Open()
-                Exit Do
-            Loop Until True
+            With SerialPort1
+                .PortName = cbbCOMPorts.Text
+                ' This uses the shared cBaudRate, while the controller below gets
+                ' Val(ComboBox1.Text). The two agree only because
+                ' ComboBox1_SelectedIndexChanged keeps cBaudRate in step with the list.
+                .BaudRate = cBaudRate
+                .Parity = IO.Ports.Parity.None
+                .DataBits = 8
+                .StopBits = IO.Ports.StopBits.One
+            End With
+            SerialPort1.Open()
         Catch e1 As Exception
 
-            e2 = e1
             ' Matched on the exact culture EnglishName. Every other culture gets the English text.
             Select Case My.Application.Culture.EnglishName
                 Case "Chinese (Taiwan)"

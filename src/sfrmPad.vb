@@ -2,7 +2,7 @@ Public Class sfrmPad
     Private Sub BT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTA.Click, BT0.Click, BT1.Click, BT2.Click, BT3.Click, BT4.Click, BT5.Click, BT6.Click, BT7.Click, BTF.Click, BTE.Click, BTD.Click, BTC.Click, BTB.Click, BT9.Click, BT8.Click
         ' Appends the third character of the button's name ("BTA" gives "A"), so renaming a button
         ' changes what it types.
-        Me.Text = Me.Text & Mid(sender.name.ToString, 3, 1)
+        Me.Text = Me.Text & Mid(sender.name, 3, 1)
     End Sub
 
     Private Sub BTBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTBack.Click

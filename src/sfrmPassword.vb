@@ -8,10 +8,9 @@ Public Class sfrmPassword
         ' Leading and trailing spaces are ignored here, so entries that differ only in outer
         ' spaces count as matching.
         If Trim(tbConfirmPassword.Text) <> Trim(tbNewPassword.Text) Then
-            Dim EnName As String = My.Application.Culture.EnglishName
             ' Only these two exact culture names get Chinese text; every other culture falls back
             ' to English.
-            Select Case EnName
+            Select Case My.Application.Culture.EnglishName
                 Case "Chinese (Taiwan)"
                     MsgBox("請再確認你的密碼！ ")
                 Case "Chinese (People's Republic of China)"
@@ -40,8 +39,7 @@ Public Class sfrmPassword
             ' The message appears after the dialog has closed.
             MsgBox("OK. ")
         Else
-            Dim EnName As String = My.Application.Culture.EnglishName
-            Select Case EnName
+            Select Case My.Application.Culture.EnglishName
                 Case "Chinese (Taiwan)"
                     MsgBox("失敗！ ")
                 Case "Chinese (People's Republic of China)"
@@ -54,9 +52,8 @@ Public Class sfrmPassword
 
     Private Sub sfrmPassword_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim i As Integer
-        Dim sEsist As Boolean = False
-        Dim EnName As String = My.Application.Culture.EnglishName
-        Select Case EnName
+        Dim bFound As Boolean = False
+        Select Case My.Application.Culture.EnglishName
             Case "Chinese (Taiwan)"
                 Me.Label1.Text = "COM 接口:"
                 Me.Label8.Text = "傳輸速率:"
@@ -84,13 +81,13 @@ Public Class sfrmPassword
         Me.cbbCOMPorts.Items.Clear()
         For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
             Me.cbbCOMPorts.Items.Add(My.Computer.Ports.SerialPortNames.Item(i))
-            If My.Computer.Ports.SerialPortNames.Item(i) = MyCOMPort Then sEsist = True
+            If My.Computer.Ports.SerialPortNames.Item(i) = MyCOMPort Then bFound = True
         Next
         Me.ckbPswdM.Checked = mPswdM
         If My.Computer.Ports.SerialPortNames.Count > 0 Then
             ' The saved port is kept only if it is still listed; otherwise the first port is
             ' chosen. This fires the selection handler, which overwrites MyCOMPort.
-            Me.cbbCOMPorts.Text = IIf(sEsist, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames.Item(0), MyCOMPort), My.Computer.Ports.SerialPortNames.Item(0))
+            Me.cbbCOMPorts.Text = IIf(bFound, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames.Item(0), MyCOMPort), My.Computer.Ports.SerialPortNames.Item(0))
         End If
         Me.ComboBox1.Text = cBaudRate.ToString
     End Sub

@@ -115,7 +115,7 @@ Public Class sfrmPropertiesA
 
         ' This rebuilds the unsigned 16-bit step from the two stored bytes, high byte first. For
         ' example, 1 and 44 give 300, and 255 and 236 give 65516.
-        TextBox1.Text = dForm(CurrentForm).xProperity(0, CurrentLine) * 256 + dForm(CurrentForm).yProperity(0, CurrentLine).ToString
+        TextBox1.Text = dForm(CurrentForm).xProperity(0, CurrentLine) * 256 + dForm(CurrentForm).yProperity(0, CurrentLine)
         Dim n As Integer
         n = Val(TextBox1.Text)
         ' Values above 32768 are read back as negative. For example, 65516 becomes (65536 - 65516)

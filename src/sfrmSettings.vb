@@ -9,8 +9,8 @@ Public Class sfrmSettings
     Dim SD As String
     Dim mselect As Integer = 0
     Private Sub sfrmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim Fd As Integer
-        Dim Cp As Boolean = False
+        Dim i As Integer
+        Dim bFound As Boolean = False
 
         ' Only these two cultures get translated captions. Every other culture keeps the
         ' designer's English text.
@@ -91,15 +91,15 @@ Public Class sfrmSettings
         tbPassword.Text = IIf(mPswdM = True, mPassword, "")
         cbbCOMPorts.Items.Clear()
 
-        For Fd = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cbbCOMPorts.Items.Add(My.Computer.Ports.SerialPortNames(Fd))
-            If My.Computer.Ports.SerialPortNames(Fd) = MyCOMPort Then
-                Cp = True
+        For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
+            cbbCOMPorts.Items.Add(My.Computer.Ports.SerialPortNames(i))
+            If My.Computer.Ports.SerialPortNames(i) = MyCOMPort Then
+                bFound = True
             End If
         Next
         ' The saved port is used when it is among the ports present. Otherwise the first listed
         ' port is chosen.
-        If My.Computer.Ports.SerialPortNames.Count > 0 Then cbbCOMPorts.Text = IIf(Cp = True, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
+        If My.Computer.Ports.SerialPortNames.Count > 0 Then cbbCOMPorts.Text = IIf(bFound = True, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
         ComboBox1.Text = cBaudRate.ToString
     End Sub
 
@@ -129,14 +129,14 @@ Public Class sfrmSettings
             End With
             SerialPort1.Open()
 
-        Catch mue As Exception
+        Catch ex As Exception
             Select Case My.Application.Culture.EnglishName
                 Case "Chinese (Taiwan)"
-                    MsgBox("無法建立連線！   " & Chr(13) & Chr(10) & "請檢查連接線路以及  " & Chr(13) & Chr(10) & "確認 BCP-8000 是否正常開機與設定。", vbInformation, "Download AP Template")
+                    MsgBox("無法建立連線！   " & vbCrLf & "請檢查連接線路以及  " & vbCrLf & "確認 BCP-8000 是否正常開機與設定。", vbInformation, "Download AP Template")
                 Case "Chinese (People's Republic of China)"
-                    MsgBox("无法建立联机！   " & Chr(13) & Chr(10) & "请检查连接线路以及  " & Chr(13) & Chr(10) & "确认 BCP-8000 是否正常开机与设定。", vbInformation, "Download AP Template")
+                    MsgBox("无法建立联机！   " & vbCrLf & "请检查连接线路以及  " & vbCrLf & "确认 BCP-8000 是否正常开机与设定。", vbInformation, "Download AP Template")
                 Case Else
-                    MsgBox("Communications failed to establish.   " & Chr(13) & Chr(10) & "Check physical connections and  " & Chr(13) & Chr(10) & "make sure BCP-8000 is powered up.", vbInformation, "Download AP Template")
+                    MsgBox("Communications failed to establish.   " & vbCrLf & "Check physical connections and  " & vbCrLf & "make sure BCP-8000 is powered up.", vbInformation, "Download AP Template")
             End Select
             If SerialPort1.IsOpen = True Then
                 SerialPort1.Close()
@@ -271,11 +271,11 @@ Public Class sfrmSettings
             If OpenFileDialog1.FileName = "" Then Exit Sub
             ' 26 hex characters means 13 bytes. Shorter or longer files are refused before any
             ' control is touched.
-            If Len(My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName).ToString) <> 26 Then
+            If Len(My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)) <> 26 Then
 
                 MsgBox("Can't open file ! ", vbCritical, "Open")
             Else
-                SD = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName).ToString()
+                SD = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
                 ' Characters 6-7 are the day-of-week byte. A value above 127 means bit 7, the
                 ' delete flag, is set. The rest of the clock is not restored, because the current
                 ' time is stamped on send and save.
@@ -285,7 +285,7 @@ Public Class sfrmSettings
                 ' Clamped because a stored 255 ("always on") is above this slider's maximum of 99.
                 TrackBar2.Value = Math.Min(CInt(Val("&H" & SD.Substring(16, 2))), TrackBar2.Maximum)
                 TBV1.Text = Val("&H" & SD.Substring(16, 2)).ToString
-                If Val(TBV1.Text = 255) <> 0 Then
+                If TBV1.Text = 255 Then
                     ' For "always on", the slider goes back to its default of 10 and only the
                     ' check box carries the setting.
                     TBV1.Text = "10"
@@ -312,7 +312,7 @@ Public Class sfrmSettings
                 ' Same clamp and 255 handling as the backlight, using the LED default of 5.
                 TrackBar5.Value = Math.Min(CInt(Val("&H" & SD.Substring(24, 2))), TrackBar5.Maximum)
                 TBV3.Text = Val("&H" & SD.Substring(24, 2)).ToString
-                If Val(TBV3.Text = 255) <> 0 Then
+                If TBV3.Text = 255 Then
                     TBV3.Text = "5"
                     TrackBar5.Value = 5
                     CheckBox5.Checked = True

@@ -38,7 +38,7 @@ Public Class sfrmUpdate
         Next
 
         ' Selects the saved port if it is still listed, otherwise the first port. With no ports
-        ' the box stays empty, and OK then fails at Open. Setting Text raises
+        ' the box stays empty, and OK then fails when the empty PortName is set. Setting Text raises
         ' SelectedIndexChanged, which writes the choice back to MyCOMPort.
         If My.Computer.Ports.SerialPortNames.Count > 0 Then
             Me.cbbCOMPorts.Text = IIf(lFound, _
