@@ -1,5 +1,3 @@
-Imports System.Net.Sockets
-
 Partial Public Class frmMenuForm
     Inherits System.Windows.Forms.Form
 
@@ -88,7 +86,7 @@ Partial Public Class frmMenuForm
         CheckBox42.Checked = IIf((M(12) And &H2) = &H2, False, True)
         CheckBox40.Checked = IIf((M(30) And &H2) = &H2, False, True)
 
-        ' M(2) bit 32 and M(3) bit 1 also drive CheckBox43 and 41. M(3) bit 1 further drives
+        ' M(2) &H20 and M(3) bit 0 also drive CheckBox43 and 41. M(3) bit 0 further drives
         ' CheckBox51 and 55, so these boxes always load the same value.
         CheckBox48.Checked = IIf((M(2) And 32) = 32, True, False)
         CheckBox46.Checked = IIf((M(3) And 1) = 1, True, False)
@@ -222,7 +220,7 @@ Partial Public Class frmMenuForm
     End Sub
 
     ''' <summary>
-    ''' CheckBox17-20 show M(5) bits that are editable only while M(2) bit 1 is shown as set.
+    ''' CheckBox17-20 show M(5) bits that are editable only while M(2) bit 0 (CheckBox21) is shown as set.
     ''' </summary>
     Private Sub CheckBox21_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox21.CheckedChanged
         If CheckBox21.Checked = True Then

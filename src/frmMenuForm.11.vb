@@ -657,7 +657,7 @@ Partial Public Class frmMenuForm
 
     ''' <summary>
     ''' Same rule as tbCaption: at most 16 bytes in Encoding.Default, reverting to Tag when
-    ''' exceeded. tbItem1 to tbItem10 and Prompt1 to Prompt4 each repeat it, so changing the limit
+    ''' exceeded. tbItem1 to tbItem10 and Prompt1 to Prompt8 each repeat it, so changing the limit
     ''' means changing every copy.
     ''' </summary>
     Private Sub tbItem1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbItem1.TextChanged

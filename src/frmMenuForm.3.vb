@@ -2,13 +2,13 @@ Partial Public Class frmMenuForm
     Inherits System.Windows.Forms.Form
 
     ' *****************************************************************************
-    ' * Subs to handle Tab_5 - Lookups 1                                          *
+    ' * Subs to handle the Lookup tab                                             *
     ' ***************************************************************************** 
     Public Sub RedrawLookup(ByVal mLookup As Integer)
 
 
         ' *****************************************************************************
-        ' * Update Lookup 1 and 2                                                     *
+        ' * Show lookup mLookup                                                       *
         ' ***************************************************************************** 
 
         TextBox24.Text = dLookup(mLookup).MemberLength.ToString()
@@ -155,7 +155,7 @@ Partial Public Class frmMenuForm
 
     End Sub
     ' *****************************************************************************
-    ' * Subs to handle Tab_8 - Menus                                              *
+    ' * Subs to handle the Menu tab                                               *
     ' ***************************************************************************** 
     Private Sub RedrawMenu(ByVal mMenu As Integer)
         ' *****************************************************************************

@@ -1313,11 +1313,10 @@ Partial Public Class frmMenuForm
         cbMenuName.SelectedIndex = 0
         Call RedrawMenu(0)
         Call RedrawBarcode()
-        ' ComboBox1.SelectedIndex comes straight from dLookup(0).Name, so Name must convert with
-        ' CInt to -1 or to 0 through 2, since ComboBox1 has three entries with lookup files 1 to 3
-        ' at 0 to 2. A non-numeric string or any other number throws here, and the rest of the
+        ' ComboBox1.SelectedIndex comes straight from dLookup(0).Name, a Byte. ComboBox1 has three
+        ' entries, lookup files 1 to 3 at 0 to 2, so a Name above 2 throws here and the rest of the
         ' load never runs, including the b* and N copies.
-        ComboBox1.SelectedIndex = CInt(dLookup(0).Name)
+        ComboBox1.SelectedIndex = dLookup(0).Name
         ' This second redraw comes after the ComboBox1 assignment, so the lookup page is drawn
         ' with that selection in place. The earlier RedrawLookup(0) ran before it was set.
         Call RedrawLookup(0)

@@ -1,7 +1,3 @@
-Imports ControllerBCP8000.Form
-Imports ControllerBCP8000
-Imports ControllerBCP8000.Device
-
 Partial Public Class frmMenuForm
     Inherits System.Windows.Forms.Form
 
@@ -268,7 +264,7 @@ Partial Public Class frmMenuForm
             If DataType1.SelectedIndex = 3 Or DataType1.SelectedIndex = 7 Or DataType1.SelectedIndex > 11 Then
 
                 Property1.Enabled = True
-                MaxLength1.Text = CStr(50)
+                MaxLength1.Text = "50"
             Else
                 Property1.Enabled = False
 
@@ -392,7 +388,7 @@ Partial Public Class frmMenuForm
             If DataType2.SelectedIndex = 3 Or DataType2.SelectedIndex = 7 Or DataType2.SelectedIndex > 11 Then
 
                 Property2.Enabled = True
-                MaxLength2.Text = CStr(50)
+                MaxLength2.Text = "50"
             Else
                 Property2.Enabled = False
 
@@ -512,7 +508,7 @@ Partial Public Class frmMenuForm
             If DataType3.SelectedIndex = 3 Or DataType3.SelectedIndex = 7 Or DataType3.SelectedIndex > 11 Then
 
                 Property3.Enabled = True
-                MaxLength3.Text = CStr(50)
+                MaxLength3.Text = "50"
             Else
                 Property3.Enabled = False
 
@@ -632,7 +628,7 @@ Partial Public Class frmMenuForm
             If DataType4.SelectedIndex = 3 Or DataType4.SelectedIndex = 7 Or DataType4.SelectedIndex > 11 Then
 
                 Property4.Enabled = True
-                MaxLength4.Text = CStr(50)
+                MaxLength4.Text = "50"
             Else
                 Property4.Enabled = False
 

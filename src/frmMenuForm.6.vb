@@ -1,4 +1,3 @@
-Imports ControllerBCP8000
 Partial Public Class frmMenuForm
     Inherits System.Windows.Forms.Form
 

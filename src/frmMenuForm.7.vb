@@ -1,4 +1,3 @@
-Imports ControllerBCP8000
 Partial Public Class frmMenuForm
     Inherits System.Windows.Forms.Form
 
@@ -138,7 +137,7 @@ Partial Public Class frmMenuForm
                 M(16) = Val("&H" & Mid(TextBox2.Text, 1, 2))
                 M(17) = Val("&H" & Mid(TextBox2.Text, 3, 2))
                 M(18) = Val("&H" & Mid(TextBox2.Text, 5, 2))
-                ' Bit 4 of M(7) marks the three-byte form. TextBox2 "0D0A1B" gives 13, 10, 27.
+                ' Bit 2 (&H4) of M(7) marks the three-byte form. TextBox2 "0D0A1B" gives 13, 10, 27.
                 M(7) = M(7) Or 4
                 Button37.Image = ImageList1.Images(0)
                 Button38.Image = ImageList1.Images(1)
@@ -157,24 +156,24 @@ Partial Public Class frmMenuForm
             M(3) = IIf(CheckBox34.Checked, M(3) Or &H10, M(3) And &HEF)
             M(30) = IIf(CheckBox33.Checked, M(30) Or 1, M(30) And &HFE)
 
-            If RadioButton12.Checked Then 'English
+            If RadioButton12.Checked Then 'MOD 10-10
                 ' Bits 4–5 of M(29) (&HCF clears &H30): 01 for RadioButton12, 00 for
                 ' RadioButton11, 10 for any other choice.
                 M(29) = (M(29) And &HCF) Or &H10
-            ElseIf RadioButton11.Checked Then 'Chinese
+            ElseIf RadioButton11.Checked Then 'MOD 10
                 M(29) = (M(29) And &HCF)
             Else
-                M(29) = (M(29) And &HCF) Or &H20 'French
+                M(29) = (M(29) And &HCF) Or &H20 'MOD 11-10
             End If
 
-            If RadioButton16.Checked Then 'English
+            If RadioButton16.Checked Then 'Truncate 1st checkdigit
                 ' Bits 6–7 of M(29): 01 for RadioButton16, 00 for RadioButton15, 11 for any other
                 ' choice.
                 M(29) = (M(29) And &H3F) Or &H40
-            ElseIf RadioButton15.Checked Then 'Chinese
+            ElseIf RadioButton15.Checked Then 'Transmit checkdigit
                 M(29) = (M(29) And &H3F)
             Else
-                M(29) = (M(29) And &H3F) Or &HC0 'French
+                M(29) = (M(29) And &H3F) Or &HC0 'Truncate 1st & 2nd checkdigit
             End If
 
             M(2) = IIf(CheckBox36.Checked, M(2) Or 16, M(2) And &HEF)
@@ -199,27 +198,27 @@ Partial Public Class frmMenuForm
             ' Bit 0 of M(3) is on if any of the four boxes is checked.
             M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or 1, M(3) And &HFE)
 
-            'QR
+            'EAN-13
             M(12) = IIf(CheckBox38.Checked, M(12) Or 4, M(12) And &HFB)
             M(12) = IIf(CheckBox39.Checked, M(12) And &HFE, M(12) Or 1)
             M(12) = IIf(CheckBox42.Checked, M(12) And &HFD, M(12) Or 2)
             M(30) = IIf(CheckBox40.Checked, M(30) And &HFD, M(30) Or 2)
-            'DM
+            'UPC-A
             M(2) = IIf(CheckBox48.Checked, M(2) Or &H20, M(2) And &HDF)
             M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or 1, M(3) And &HFE)
             M(12) = IIf(CheckBox45.Checked, M(12) Or &H20, M(12) And &HDF)
             M(12) = IIf(CheckBox44.Checked, M(12) And &HEF, M(12) Or &H10)
             M(12) = IIf(CheckBox47.Checked, M(12) Or 8, M(12) And &HF7)
-            'GS1
+            'EAN-8
             M(2) = IIf(CheckBox52.Checked, M(2) Or &H40, M(2) And &HBF)
             M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or 1, M(3) And &HFE)
             M(12) = IIf(CheckBox50.Checked, M(12) Or &H80, M(12) And &H7F)
             M(12) = IIf(CheckBox49.Checked, M(12) And &HBF, M(12) Or &H40)
 
-            'Rotation
+            'EAN-8 to EAN-13 conversion
             If RadioButton21.Checked Then
                 ' Bit 1 of M(11) is cleared either way. Only bit 3 of M(13) depends on the
-                ' rotation choice.
+                ' conversion choice.
                 M(11) = M(11) And &HFD
                 M(13) = M(13) And &HF7
             Else
@@ -228,7 +227,7 @@ Partial Public Class frmMenuForm
             End If
 
 
-            'info code
+            'UPC-E
             M(2) = IIf(CheckBox57.Checked, M(2) Or &H80, M(2) And &H7F)
             M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or 1, M(3) And &HFE)
             M(13) = IIf(CheckBox54.Checked, M(13) Or 2, M(13) And &HFD)

@@ -1,4 +1,3 @@
-Imports ControllerBCP8000.Module1
 Partial Public Class frmMenuForm
     Inherits System.Windows.Forms.Form
 
@@ -178,11 +177,12 @@ Partial Public Class frmMenuForm
 
         With dMenu(CurrentMenu)
             ' As NextItem below: list indices 0 to 10 are stored as they are. Higher indices are
-            ' shifted by &H76, so index 11 is stored as 129. An unselected list (-1) is stored as -1.
+            ' shifted by &H76, so index 11 is stored as 129. An unselected list (-1) does not fit
+            ' the Byte field and throws OverflowException.
             .Esc = IIf(cbMenuESC.SelectedIndex > 10, cbMenuESC.SelectedIndex + &H76, cbMenuESC.SelectedIndex)
             .Caption = tbCaption.Text
-            ' Starting from 0 clears any flags saved earlier. Bit 1 is bPass, bit 2 is bSaveCap
-            ' and bit 4 is bSaveSel, so all three checked gives 7.
+            ' Starting from 0 clears any flags saved earlier. Value 1 is bPass, 2 is bSaveCap and 4
+            ' is bSaveSel, so all three checked gives 7.
             .Data = 0 Or IIf(bPass.Checked, 1, 0)
             .Data = .Data Or IIf(bSaveCap.Checked, 2, 0)
             .Data = .Data Or IIf(bSaveSel.Checked, 4, 0)

@@ -13,8 +13,8 @@ Partial Public Class frmMenuForm
         ' code has to reverse the same mapping.
         dForm(CurrentForm).Esc = IIf(cbESC.SelectedIndex > 10, 118 + cbESC.SelectedIndex, cbESC.SelectedIndex)
         dForm(CurrentForm).NextItem = IIf(cbNext.SelectedIndex > 10, 118 + cbNext.SelectedIndex, cbNext.SelectedIndex)
-        ' A combo box with no selection gives SelectedIndex -1, and that value is stored unchanged
-        ' here and in the lines below.
+        ' A combo box with no selection gives SelectedIndex -1, which does not fit these Byte
+        ' fields and throws OverflowException.
         dForm(CurrentForm).DateStamp = cbDateStamp.SelectedIndex
         dForm(CurrentForm).TimeStamp = cbTimeStamp.SelectedIndex
         dForm(CurrentForm).Record = cbRecord.SelectedIndex
@@ -91,17 +91,17 @@ Partial Public Class frmMenuForm
     ''' hold at least as many entries.
     ''' </summary>
     Private Sub RestoreVal()
-        Dim ItemCount As Integer
-        For ItemCount = 0 To 9
-            dMenu(ItemCount) = bMenu(ItemCount)
-            dForm(ItemCount) = bForm(ItemCount)
+        Dim i As Integer
+        For i = 0 To 9
+            dMenu(i) = bMenu(i)
+            dForm(i) = bForm(i)
         Next
 
         StartFrom = bStartFrom
         Delimiter1 = bDelimiter1
         Delimiter2 = bDelimiter2
-        For ItemCount = 0 To 127
-            M(ItemCount) = N(ItemCount)
+        For i = 0 To 127
+            M(i) = N(i)
         Next
 
     End Sub
