@@ -1037,10 +1037,10 @@ Partial Class frmMenuForm
         Me.GroupBox12.Location = New System.Drawing.Point(168, 146)
         Me.GroupBox12.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.GroupBox12.Name = "GroupBox12"
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
+        Me.InitializeEanUpcPages()
+        Me.InitializeCodeIdWandTwoOfFivePages()
+        Me.InitializeVerifyPageAndFieldRows()
+        Me.InitializeFormAndMenuTabs()
+        Me.InitializeLookupStartupTabsAndForm()
     End Sub
 End Class

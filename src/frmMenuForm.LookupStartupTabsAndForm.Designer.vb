@@ -6,7 +6,7 @@ Partial Class frmMenuForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeLookupStartupTabsAndForm()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMenuForm))
         Me.tabLookup.Controls.Add(Me.ofs2)
         Me.tabLookup.Controls.Add(Me.ofs1)

@@ -5,7 +5,7 @@ Partial Class frmMenuForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeEanUpcPages()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMenuForm))
         Me.GroupBox12.Padding = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.GroupBox12.Size = New System.Drawing.Size(560, 171)

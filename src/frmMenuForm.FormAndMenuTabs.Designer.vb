@@ -5,7 +5,7 @@ Partial Class frmMenuForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeFormAndMenuTabs()
         Me.DataSource1.Location = New System.Drawing.Point(487, 111)
         Me.DataSource1.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.DataSource1.Name = "DataSource1"

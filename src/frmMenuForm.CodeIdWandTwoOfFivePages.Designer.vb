@@ -6,7 +6,7 @@ Partial Class frmMenuForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeCodeIdWandTwoOfFivePages()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMenuForm))
         Me.Label50.Location = New System.Drawing.Point(193, 260)
         Me.Label50.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
