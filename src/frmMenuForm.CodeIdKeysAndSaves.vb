@@ -1,6 +1,4 @@
 Partial Public Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Returns True if any key text box other than the one for key mI holds exactly mTxt. The box
     ''' for key N is TextBox(N-36), so "45" skips TextBox9 and "59" skips TextBox23. Every box is

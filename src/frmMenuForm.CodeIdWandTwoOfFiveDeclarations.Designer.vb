@@ -1,6 +1,4 @@
 Partial Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents Button59 As System.Windows.Forms.Button
     Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
     Friend WithEvents CheckBox69 As System.Windows.Forms.CheckBox

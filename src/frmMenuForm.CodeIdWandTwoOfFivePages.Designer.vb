@@ -1,6 +1,4 @@
 Partial Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     'Windows Form Designer
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  

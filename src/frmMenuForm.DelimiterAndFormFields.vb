@@ -1,6 +1,4 @@
 Partial Public Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Delimiter "1" allows only the first character pair. "0" disables both pairs and empties
     ''' them. Any other value enables both pairs.

@@ -1,6 +1,4 @@
 Partial Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     Private WithEvents btOK As System.Windows.Forms.Button
     Private WithEvents cbLookup8 As System.Windows.Forms.ComboBox
     Private WithEvents cbLookup7 As System.Windows.Forms.ComboBox

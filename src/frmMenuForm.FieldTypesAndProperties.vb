@@ -1,6 +1,4 @@
 Partial Public Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     Private Sub DataType5_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataType5.SelectedIndexChanged
         ' The list is rebuilt from empty on every type change. Without the Clear, each change
         ' would append another set of entries. Lookup choices depend on the data type, so they

@@ -1,6 +1,4 @@
 Partial Public Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Load handler. It applies traditional or simplified Chinese text to the labels and list
     ''' entries, selects the first form, menu and lookup, and draws each page. It then fills the

@@ -1,6 +1,4 @@
 Partial Public Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     ' *****************************************************************************
     ' * Subs to handle the Lookup tab                                             *
     ' ***************************************************************************** 

@@ -1,6 +1,4 @@
 Partial Public Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' GroupBox9 and CheckBoxes 29 and 28 are usable only while CheckBox30 is checked. Disabling
     ''' leaves their Checked values as they are.

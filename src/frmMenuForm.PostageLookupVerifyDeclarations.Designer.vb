@@ -1,6 +1,4 @@
 Partial Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
     Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton

@@ -1,6 +1,4 @@
 Partial Public Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Empty text is skipped so Substring never gets a negative start. A comma only counts as the
     ''' last character, and mR is shared by Prompt5 to Prompt8 and never cleared here.

@@ -1,6 +1,4 @@
 Partial Public Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Checks the template entries and packs the form into M. It returns True only when every check
     ''' passes. A failed check shows a message, selects the tab holding the bad field and returns

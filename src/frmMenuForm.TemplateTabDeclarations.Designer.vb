@@ -1,6 +1,4 @@
 Partial Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     Private WithEvents tbcAPTemplate As System.Windows.Forms.TabControl
     Private WithEvents tabForm As System.Windows.Forms.TabPage
     Private WithEvents label17 As System.Windows.Forms.Label

@@ -1,6 +1,4 @@
 Partial Public Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeVerifyPageAndFieldRows()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMenuForm))

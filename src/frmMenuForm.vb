@@ -97,7 +97,7 @@ Partial Public Class frmMenuForm
     Friend WithEvents Label47 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' MyTab is an Integer field and starts at 0 until something assigns it.
+    ''' The tab shown last, whose controls are saved when another tab is chosen.
     ''' </summary>
     Private MyTab As Integer
 End Class
