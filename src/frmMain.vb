@@ -329,9 +329,6 @@ Public Class frmMain
         MyCOMPort = My.Settings.mComPort
         lFileName = My.Settings.lFileName
         mR = My.Settings.mReservedWord
-        If My.Settings.mComPort <> "" Then
-            MyCOMPort = My.Settings.mComPort
-        End If
         '=======================================================
         '*************************************************
         For i = 0 To 9
